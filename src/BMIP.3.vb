@@ -1,0 +1,4 @@
+Partial Public Class BMIP
+    Inherits System.Windows.Forms.Form
+
+End Class
