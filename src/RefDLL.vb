@@ -9,7 +9,7 @@ Module RefDLL
     ''' Declare without Ansi, Unicode or Auto marshals String arguments as ANSI. This is the only
     ''' entry point whose two leading arguments are strings.
     ''' </summary>
-    Declare Function GENBUC_Config Lib "nisdGENBUCcmd.dll" (ByRef Param1 As String, ByRef Param2 As String, ByVal Param3 As UInteger, ByVal Param4 As UInteger, ByVal Param5 As UInteger, ByVal Param6 As UInteger) As Byte
+    Declare Function GENBUC_Config Lib "nisdGENBUCcmd.dll" (ByVal Param1 As String, ByVal Param2 As String, ByVal Param3 As UInteger, ByVal Param4 As UInteger, ByVal Param5 As UInteger, ByVal Param6 As UInteger) As Byte
     ''' <summary>
     ''' A Byte() passed ByVal goes to the native code as a pointer to its first element, so the DLL
     ''' can write its reply straight into the caller's array.
@@ -40,7 +40,7 @@ Module RefDLL
     ''' <summary>
     ''' Unlike the other commands, the third argument here is a String, marshalled as ANSI.
     ''' </summary>
-    Declare Function GENBUC_SENDFILE Lib "nisdGENBUCcmd.dll" (ByVal Parm1 As Byte(), ByVal Parm2 As Byte(), ByRef Param3 As String, ByVal Param4 As UInteger, ByVal Param5 As UInteger, ByVal Param6 As UInteger) As Byte
+    Declare Function GENBUC_SENDFILE Lib "nisdGENBUCcmd.dll" (ByVal Parm1 As Byte(), ByVal Parm2 As Byte(), ByVal Param3 As String, ByVal Param4 As UInteger, ByVal Param5 As UInteger, ByVal Param6 As UInteger) As Byte
     Declare Function GENBUC_STATUSFILE Lib "nisdGENBUCcmd.dll" (ByVal Parm1 As Byte(), ByVal Parm2 As Byte(), ByVal Param3 As UInteger, ByVal Param4 As UInteger, ByVal Param5 As UInteger, ByVal Param6 As UInteger) As Byte
     Declare Function GENBUC_BUC_RST Lib "nisdGENBUCcmd.dll" (ByVal Parm1 As Byte(), ByVal Parm2 As Byte(), ByVal Param3 As UInteger, ByVal Param4 As UInteger, ByVal Param5 As UInteger, ByVal Param6 As UInteger) As Byte
     Declare Function GENBUC_GBUCADR Lib "nisdGENBUCcmd.dll" (ByVal Parm1 As Byte(), ByVal Parm2 As Byte(), ByVal Param3 As UInteger, ByVal Param4 As UInteger, ByVal Param5 As UInteger, ByVal Param6 As UInteger) As Byte

@@ -1,0 +1,63 @@
+''' <summary>
+''' What the tests share: the program's own form instances (as frm_MENU and BMIP reach each other),
+''' answering a message box as a user would, and connecting as the menu does.
+''' </summary>
+Module Ui
+
+    Function Menu() As frm_MENU
+        Return Global.ZennoZo.My.MyProject.Forms.frm_MENU
+    End Function
+
+    Function Main() As BMIP
+        Return Global.ZennoZo.My.MyProject.Forms.BMIP
+    End Function
+
+    ''' <summary>
+    ''' Runs act; a message box that it opens is answered with the button captioned button.
+    ''' Returns the box's text, or Nothing when none came.
+    ''' </summary>
+    Function Answer(ByVal button As String, ByVal act As Action) As String
+        Dim said As String = Nothing
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick,
+            Sub()
+                Dim box = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
+                If box Is Nothing Then Exit Sub
+                t.Stop()
+                said = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
+                box.Controls.OfType(Of Button).First(Function(b) b.Text = button).PerformClick()
+            End Sub
+        t.Start()
+        act()
+        t.Stop()
+        t.Dispose()
+        Return said
+    End Function
+
+    ''' <summary>Opens the menu as the program starts it.</summary>
+    Function OpenMenu() As frm_MENU
+        Menu().Show()
+        Application.DoEvents()
+        Return Menu()
+    End Function
+
+    ''' <summary>Connects over HOST to host, as a user would; True when the main window shows.</summary>
+    Function Connect(Optional ByVal host As String = "localhost") As Boolean
+        OpenMenu()
+        Menu().RadioButton2.Checked = True
+        Menu().TextBox1.Text = host
+        Menu().btn_Connect.PerformClick()
+        Application.DoEvents()
+        Return Main().Visible
+    End Function
+
+    ''' <summary>Closes both windows, so the next test starts the program anew.</summary>
+    Sub CloseAll()
+        For Each f In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
+        Application.DoEvents()
+        RefDLL.isServise = False
+        RefDLL.isDirect = False
+    End Sub
+End Module
