@@ -331,4 +331,65 @@ Partial Public Class BMIP
     ''' </summary>
     Private AutoDuty As String
 
+    Private Sub BMIP_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        ' The service pages show only behind the service key that frm_MENU read from Service.ini.
+        tsmPAGE3.Visible = RefDLL.isServise
+        tsmPAGE4.Visible = RefDLL.isServise
+        tsmPAGE6.Visible = RefDLL.isServise
+
+        ' "Extend Menu" shows the controls that the designer hides and this form handles.
+        If RefDLL.isDirect = True Then
+            For Each c As Control In New Control() {Sd_Band_Universal, Sd_Band_Standard, _
+                    Label44, txtGRef, Sd_Pll_Int, Sd_Pll_Ext, Label35, txtGLed, Sd_LED_En, Sd_LED_Dis, _
+                    btnRFanTimer, btnRlutch, Label11, Panel4, Alm10, Alm11, Alm12, Alm13, Alm14, _
+                    Label139, Panel10, Label42, Label140, Label141, btnSelFile, txtHexFile, btnSndFile, btnBUCReset, _
+                    Label144, Label48, txtInterval, Label46, Label45, Label50, Label49, chkBS, chkFS, _
+                    btn_FTable, btn_sFTable, cmbFrq, btnGetVersion, btncBUCResart, Label179, txtVer01, txtVer11, _
+                    btn_CmdUser}
+                c.Visible = True
+                c.Enabled = True
+            Next
+        End If
+
+    End Sub
+
+    Private Sub BMIP_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' The menu is only hidden while this window is open; closing it ends the program.
+        frm_MENU.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Each menu item shows its page alone and turns GreenYellow; the Parm row and SEND belong to
+    ''' the Direct Command page.
+    ''' </summary>
+    Private Sub tsmPAGE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmPAGE1.Click, tsmPAGE2.Click, tsmPAGE3.Click, tsmPAGE4.Click, tsmPAGE5.Click, tsmPAGE6.Click
+
+        Dim items() As ToolStripMenuItem = {tsmPAGE1, tsmPAGE2, tsmPAGE3, tsmPAGE4, tsmPAGE5, tsmPAGE6}
+        Dim pages() As GroupBox = {GroupBox1, GroupBox2, GroupBox3, GroupBox4, GroupBox5, GroupBox6}
+
+        For i As Integer = 0 To 5
+            pages(i).Visible = (items(i) Is sender)
+            items(i).BackColor = IIf(items(i) Is sender, Color.GreenYellow, Color.LightGray)
+        Next
+        For Each c As Control In New Control() {lblParm3, lblParm4, lblParm5, lblParm6, lblParm7, lblParm8, lblParm9, lblParm10, _
+                txtParm3, txtParm4, txtParm5, txtParm6, txtParm7, txtParm8, txtParm9, txtParm10, btnSend}
+            c.Visible = (sender Is tsmPAGE5)
+        Next
+
+    End Sub
+
+    Private Sub btn_EXIT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_EXIT.Click
+        If MsgBox("The program will be shut down.;" + vbCrLf + vbCrLf + _
+                          "プログラムを終了します;", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then Me.Close()
+    End Sub
+
+    Private Sub btn_clrsd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_clrsd.Click, btn_clrall.Click
+        Sd_frame.Clear()
+    End Sub
+
+    Private Sub btn_clrrd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_clrrd.Click, btn_clrall.Click
+        Rd_frame.Clear()
+    End Sub
+
 End Class

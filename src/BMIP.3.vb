@@ -1,4 +1,0 @@
-Partial Public Class BMIP
-    Inherits System.Windows.Forms.Form
-
-End Class
