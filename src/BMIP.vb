@@ -392,4 +392,235 @@ Partial Public Class BMIP
         Rd_frame.Clear()
     End Sub
 
+    ''' <summary>
+    ''' Command names by code, in RefDLL's order: code &amp;H02 is sent by RefDLL.GENBUC_SPAONOFF.
+    ''' </summary>
+    Shared ReadOnly CmdName As New Dictionary(Of Integer, String) From {
+        {&H1, "GSYSSTATUS"}, {&H2, "SPAONOFF"}, {&H3, "SBUCADR"}, {&H4, "SCARFREQ"}, {&H5, "SATTGAIN"},
+        {&H6, "GATTGAIN"}, {&H7, "RFANSTATUS"}, {&H8, "GFANSTATUS"}, {&H9, "GPSOUT_CH"}, {&HA, "GTEMP_CH"},
+        {&HB, "GPAPWR"}, {&HC, "GSYSALARM"}, {&HD, "GBANDFILT"}, {&HE, "SBANDFILT"}, {&HF, "GPLLREF"},
+        {&H10, "SPLLREF"}, {&H11, "GLEDONOFF"}, {&H12, "SLEDONOFF"}, {&H13, "GEXTPSONOFF"}, {&H14, "SEXTPSONOFF"},
+        {&H15, "SFANCTRLMODE"}, {&H16, "SFANCTRLDUTY"}, {&H7B, "PROG_UPDATE"}, {&H7C, "SENDFILE"},
+        {&H7D, "STATUSFILE"}, {&H7E, "BUC_RST"}, {&HFF, "GBUCADR"},
+        {&HD0, "GPARAWPOWER"}, {&HD1, "GPACOMPTABLE"}, {&HD2, "SPACOMPTABLE"}, {&HD3, "GPAFREQTABLE"},
+        {&HD4, "SPAFREQTABLE"}, {&HD5, "GPATEMPTABLE"}, {&HD6, "SPATEMPTABLE"}, {&HD7, "GPAPOLYTABLE"},
+        {&HD8, "SPAPOLYTABLE"}, {&HD9, "GPARAWDATA"}, {&HDA, "GALARMLOG"}, {&HDB, "RALARMLOG"},
+        {&HDC, "GPAOVERDET"}, {&HDD, "SPAOVERDET"}, {&HDE, "GPARAMVAL"}, {&HDF, "SPARAMVAL"}, {&HE0, "GDACCORR"},
+        {&HE1, "SDACCORR"}, {&HE2, "SDACDATA"}, {&HE3, "GDACTABLE"}, {&HE4, "SDACTABLE"}, {&HE5, "GIDSRAWDATA"},
+        {&HE6, "SIFEQCAP"}, {&HE7, "GIFEQCAP"}, {&HE8, "SEQDACVAL"}, {&HE9, "GEQDACVAL"}, {&HFA, "BUC_REBOOT"},
+        {&HFB, "GBUCINFO"}, {&HFC, "SBUCINFO"}, {&HFD, "GSOFTWAREVER_EX"}, {&HFE, "SCMDALLOW"}}
+
+    ''' <summary>
+    ''' The log file that Get All Status writes while it repeats.
+    ''' </summary>
+    Private LogPath As String
+
+    ''' <summary>
+    ''' The one place every command goes through. It sends code with the numeric arguments p3 to p6
+    ''' (ptr3 in place of p3 for a command that takes a buffer or a path) and the data bytes in data,
+    ''' appends its line to Sd_frame and the reply's, or the error's, to Rd_frame, and returns True
+    ''' when the device answered 0. The reply is then in RefDLL.intP2.
+    ''' </summary>
+    Private Function SendCmd(ByVal code As Integer, Optional ByVal p3 As UInteger = 0, Optional ByVal p4 As UInteger = 0, _
+                             Optional ByVal p5 As UInteger = 0, Optional ByVal p6 As UInteger = 0, _
+                             Optional ByVal data() As Byte = Nothing, Optional ByVal ptr3 As Object = Nothing) As Boolean
+
+        ReDim RefDLL.intP1(256)
+        ReDim RefDLL.intP2(256)
+        If data IsNot Nothing Then data.CopyTo(RefDLL.intP1, 0)
+        RefDLL.intP3 = p3
+        RefDLL.intP4 = p4
+        RefDLL.intP5 = p5
+        RefDLL.intP6 = p6
+
+        Sd_frame.AppendText(Format(code, "X2") & "h " & CmdName(code) & " " & p3 & " " & p4 & " " & p5 & " " & p6 & _
+                            If(data Is Nothing, "", " " & RefDLL.Bparam(data)) & vbCrLf)
+        ret = GetType(RefDLL).GetMethod("GENBUC_" & CmdName(code)).Invoke(Nothing, New Object() _
+                  {RefDLL.intP1, RefDLL.intP2, If(ptr3, RefDLL.intP3), RefDLL.intP4, RefDLL.intP5, RefDLL.intP6})
+        Rd_frame.AppendText(IIf(ret = 0, RefDLL.Bparam(RefDLL.intP2), RefDLL.ErrChk(ret)) & vbCrLf)
+
+        Return ret = 0
+    End Function
+
+    ''' <summary>
+    ''' The value of n reply bytes from pos, high byte first; signed reads them as two's complement.
+    ''' </summary>
+    Private Function RdVal(ByVal pos As Integer, ByVal n As Integer, Optional ByVal signed As Boolean = False) As Long
+        Dim v As UInteger = 0
+        For i As Integer = pos To pos + n - 1
+            v = (v << 8) Or RefDLL.intP2(i)
+        Next
+        If signed = True Then Return CLng(RefDLL.UStoS(v, n))
+        Return v
+    End Function
+
+    ''' <summary>
+    ''' Shows alarm flag i of the reply on lbl: " Normal" on Silver, " Alarm" on Red.
+    ''' </summary>
+    Private Sub ShowAlm(ByVal lbl As Label, ByVal i As Integer)
+        lbl.Text = IIf(RefDLL.intP2(i) = 0, " Normal", " Alarm")
+        lbl.BackColor = IIf(RefDLL.intP2(i) = 0, Color.Silver, Color.Red)
+    End Sub
+
+    ''' <summary>
+    ''' A software version of the reply, major and minor from pos: "1.02".
+    ''' </summary>
+    Private Function VerText(ByVal pos As Integer) As String
+        Return RefDLL.intP2(pos) & "." & Format(RefDLL.intP2(pos + 1), "00")
+    End Function
+
+    Private Sub GetAllStatus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetAllStatus.Click
+
+        If SendCmd(&H1) = False Then Exit Sub
+        txtGPST.Text = IIf(RefDLL.intP2(0) = 1, "ON", "OFF")
+        txtPW.Text = Format(RdVal(1, 2, True) / 10, "0.0")
+        txtTMP.Text = RdVal(3, 1, True)
+        txtGATT.Text = Format(RefDLL.intP2(4) * 0.5, "0.0")
+        txtGBand.Text = IIf(RefDLL.intP2(5) = 1, "Universal", "Standard")
+        txtGRef.Text = IIf(RefDLL.intP2(6) = 1, "External", "Internal")
+        txtGLed.Text = IIf(RefDLL.intP2(7) = 1, "Enable", "Disable")
+        txtGEmute.Text = IIf(RefDLL.intP2(8) = 1, "Enable", "Disable")
+        txtGOffsel.Text = IIf(RefDLL.intP2(9) = 1, "Short", "Open")
+
+    End Sub
+
+    Private Sub GetFault_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetFault.Click
+
+        If SendCmd(&HC) = False Then Exit Sub
+        ' The flags stand in the order of the Alarm&Monitor page's Detail ALARM column (Alm30..Alm3H).
+        ShowAlm(Alm00, 0) : ShowAlm(Alm01, 1) : ShowAlm(Alm06, 2) : ShowAlm(Alm03, 3) : ShowAlm(Alm02, 4)
+        ShowAlm(Alm05, 5) : ShowAlm(Alm04, 7) : ShowAlm(Alm08, &HB) : ShowAlm(Alm07, &HD)
+        txtOpTime.Text = RdVal(18, 4)
+
+        If RefDLL.isDirect = True AndAlso SendCmd(&HDA) = True Then
+            ShowAlm(Alm10, 0) : ShowAlm(Alm11, 1) : ShowAlm(Alm13, 3) : ShowAlm(Alm12, 4) : ShowAlm(Alm14, 7)
+        End If
+
+    End Sub
+
+    Private Sub GetProdID_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetProdID.Click
+
+        If SendCmd(&HFF) = True Then txtAddr.Text = RefDLL.intP2(0)
+        ReDim RefDLL.ptrP3(256)
+        If SendCmd(&HFB, ptr3:=RefDLL.ptrP3) = True Then txtPwCls.Text = RdVal(0, 2)
+        If SendCmd(&HFD) = True Then txtVer.Text = VerText(0)
+
+    End Sub
+
+    Private Sub Sd_Tx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sd_Tx_En.Click, Sd_Tx_Dis.Click
+        If SendCmd(&H2, IIf(sender Is Sd_Tx_En, 1, 0)) = True Then txtGPST.Text = UCase(sender.Text)
+    End Sub
+
+    Private Sub Sd_Att_Set_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sd_Att_Set.Click
+        If cmbSatt.SelectedIndex < 0 Then Exit Sub
+        If SendCmd(&H5, cmbSatt.SelectedIndex) = True Then txtGATT.Text = cmbSatt.Text
+    End Sub
+
+    Private Sub Sd_Band_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sd_Band_Universal.Click, Sd_Band_Standard.Click
+        If SendCmd(&HE, IIf(sender Is Sd_Band_Universal, 1, 0)) = True Then txtGBand.Text = sender.Text
+    End Sub
+
+    ''' <summary>
+    ''' SEXTPSONOFF sends both settings: the clicked one, and the other as its field shows it.
+    ''' </summary>
+    Private Sub Sd_ExtPS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sd_ExtPS_En.Click, Sd_ExtPS_Dis.Click, Sd_ExtPS_Open.Click, Sd_ExtPS_Short.Click
+
+        Dim emute As String = IIf(sender Is Sd_ExtPS_En Or sender Is Sd_ExtPS_Dis, sender.Text, txtGEmute.Text)
+        Dim offsel As String = IIf(sender Is Sd_ExtPS_Open Or sender Is Sd_ExtPS_Short, sender.Text, txtGOffsel.Text)
+
+        If SendCmd(&H14, IIf(emute = "Enable", 1, 0), IIf(offsel = "Short", 1, 0)) = True Then
+            txtGEmute.Text = IIf(emute = "Enable", "Enable", "Disable")
+            txtGOffsel.Text = IIf(offsel = "Short", "Short", "Open")
+        End If
+
+    End Sub
+
+    Private Sub Sd_Pll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sd_Pll_Int.Click, Sd_Pll_Ext.Click
+        If SendCmd(&H10, IIf(sender Is Sd_Pll_Ext, 1, 0)) = True Then txtGRef.Text = sender.Text
+    End Sub
+
+    Private Sub Sd_LED_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sd_LED_En.Click, Sd_LED_Dis.Click
+        If SendCmd(&H12, IIf(sender Is Sd_LED_En, 1, 0)) = True Then txtGLed.Text = sender.Text
+    End Sub
+
+    Private Sub Sd_Addr_Set_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sd_Addr_Set.Click
+        If cmbSaddr.SelectedIndex < 0 Then Exit Sub
+        If SendCmd(&H3, cmbSaddr.SelectedIndex) = True Then txtAddr.Text = cmbSaddr.Text
+    End Sub
+
+    Private Sub btnRFanTimer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRFanTimer.Click
+        SendCmd(&H7)
+    End Sub
+
+    Private Sub btnRlutch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRlutch.Click
+
+        If SendCmd(&HDB) = False Then Exit Sub
+        For Each lbl As Label In New Label() {Alm10, Alm11, Alm12, Alm13, Alm14}
+            lbl.Text = " Normal"
+            lbl.BackColor = Color.Silver
+        Next
+
+    End Sub
+
+    Private Sub btnSelFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelFile.Click
+        Dim dlg As New OpenFileDialog
+        If dlg.ShowDialog() = DialogResult.OK Then txtHexFile.Text = dlg.FileName
+    End Sub
+
+    ''' <summary>
+    ''' Update Software, Step2: the update mode, the file, then its status as the device received it.
+    ''' </summary>
+    Private Sub btnSndFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSndFile.Click
+        If SendCmd(&H7B, 1) = True AndAlso SendCmd(&H7C, ptr3:=txtHexFile.Text) = True Then SendCmd(&H7D)
+    End Sub
+
+    Private Sub btnBUCReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBUCReset.Click
+        SendCmd(&H7E)
+    End Sub
+
+    ''' <summary>
+    ''' Get All Status: the USER PAGE's Gets once; with an interval in txtInterval (0.1 to 10 sec)
+    ''' again on Timer1 until pressed again, each round logged to a CSV file beside the program.
+    ''' </summary>
+    Private Sub btnRepeat1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRepeat1.Click
+
+        If Timer1.Enabled = True Then
+            Timer1.Stop()
+            Exit Sub
+        End If
+
+        TmpDbl = Val(txtInterval.Text)
+        If TmpDbl >= 0.1 And TmpDbl <= 10 Then
+            LogPath = Application.StartupPath & "\Status_" & Format(Now, "yyyyMMdd_HHmmss") & ".csv"
+            My.Computer.FileSystem.WriteAllText(LogPath, Hdr1 & Hdr2 & vbCrLf, False)
+            Timer1.Interval = CInt(TmpDbl * 1000)
+            Timer1.Start()
+        End If
+        Timer1_Tick(sender, e)
+
+    End Sub
+
+    ''' <summary>
+    ''' One round of Get All Status: each Get whose "Execute" box is checked; while Timer1 repeats,
+    ''' the fields go to the log as a CSV line, blank where a Get did not run.
+    ''' </summary>
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+
+        Dim line As String = ""
+
+        If chkBS.Checked = True Then GetAllStatus_Click(sender, e)
+        If chkFS.Checked = True Then GetFault_Click(sender, e)
+        GetProdID_Click(sender, e)
+        If Timer1.Enabled = False Then Exit Sub
+
+        For Each c As Control In New Control() {txtGPST, txtPW, txtTMP, txtGATT, txtGBand, txtGRef, txtGLed, txtGEmute, txtGOffsel}
+            line = line & IIf(chkBS.Checked, Trim(c.Text), "") & ","
+        Next
+        For Each c As Control In New Control() {Alm00, Alm03, Alm04, Alm01, Alm06, Alm08, Alm07, Alm02, Alm05, txtOpTime}
+            line = line & IIf(chkFS.Checked, Trim(c.Text), "") & ","
+        Next
+        My.Computer.FileSystem.WriteAllText(LogPath, line & vbCrLf, True)
+
+    End Sub
+
 End Class

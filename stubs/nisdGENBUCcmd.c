@@ -5,15 +5,20 @@
  * device's settings in memory and answers each command from them.
  *
  * Every command: GENBUC_X(p1 = data bytes sent, p2 = reply bytes, p3..p6 = numeric arguments),
- * returning 0 when done. Values in p1/p2 are high byte first, signed ones two's complement.
+ * returning 0 when done. Values in p1/p2 are high byte first, signed ones two's complement; tenths
+ * where the page shows one decimal (dBm, Volt, Amp). The layout of each command is above it.
  */
 #include <netdb.h>
 #include <stdio.h>
 #include <string.h>
 #include <sys/stat.h>
+#include <time.h>
 
 typedef unsigned char u8;
+typedef unsigned short u16;
 typedef unsigned int u32;
+
+#define ERR 0xFF /* "Other Error In DLL." */
 
 /* host, com, link (0 host, 1 RS485, 2 RS232), address, 0, timeout in ms: 1 when the link is there. */
 u8 GENBUC_Config(const char *host, const char *com, u32 link, u32 adr, u32 p5, u32 tmo)
@@ -32,4 +37,326 @@ u8 GENBUC_Config(const char *host, const char *com, u32 link, u32 adr, u32 p5, u
         return 0;
     snprintf(dev, sizeof dev, "%s%s", com[0] == '/' ? "" : "/dev/", com);
     return (link == 1 || link == 2) && stat(dev, &st) == 0 && S_ISCHR(st.st_mode);
+}
+
+/* ---- The device: what was set, and what follows from it. ---- */
+
+/* Alarm flags, in the order of the Alarm&Monitor page's Detail ALARM column (Alm30..Alm3H). */
+enum { A_SUM, A_PLL, A_NEGV, A_OVERPWR, A_FANROT, A_FANLIFE, A_VSWR, A_TEMP, A_TEMP1, A_TEMP2,
+       A_TEMP3, A_DC, A_DC1, A_CUR, A_CUR1, A_CUR2, A_CUR3, A_CUR4, NALM };
+
+/* Offsets into the threshold block par[], in GPARAMVAL's layout. */
+enum { P_HT = 0, P_LV = 4, P_HV = 12, P_OC = 20, P_CANCEL = 28, P_PWRLIM = 56, P_VSWR = 58,
+       P_VSWRMASK = 59, P_FANSTART = 61, P_FANSTOP = 62, P_FANCTRL = 63, P_DUTYMAX = 64,
+       P_DUTYMIN = 65, P_RATIO = 66, P_FANLIFE = 67, P_SENSOR = 71, P_SEL = 95, NPAR = 99 };
+
+static struct {
+    int started;
+    u8 tx, att, band, pllref, led, emute, offsel, adr;
+    u8 fanmode, fanduty;       /* 0 auto, 1 fixed duty (%) */
+    u8 alm[NALM], log[NALM];   /* alarms now, and latched until RALARMLOG */
+    u8 par[NPAR];
+    time_t on, fan;            /* power-on time, the fan timer's start */
+    char info[256];
+    u16 pwcls;
+    u8 ver[2][2], active;      /* software banks (major, minor), and the running one */
+    u8 updating, received;     /* in PROG_UPDATE mode; a file was received */
+    u32 size; u16 sum;         /* the received file's size and byte sum */
+} buc;
+
+static u32 get(const u8 *p, int n) { u32 v = 0; while (n--) v = v << 8 | *p++; return v; }
+static void put(u8 *p, int n, u32 v) { while (n--) { p[n] = v & 0xFF; v >>= 8; } }
+static int sget(const u8 *p, int n) { u32 v = get(p, n); return n == 1 ? (signed char)v : n == 2 ? (short)v : (int)v; }
+
+/* Sets the defaults at power-on: nothing alarms with them. */
+static void start(void)
+{
+    static const short ht[4] = {85, 85, 85, 85}, lv[4] = {200, 100, 40, 40}, hv[4] = {280, 140, 60, 60},
+                       oc[4] = {50, 30, 30, 30};
+    int i;
+
+    if (buc.started)
+        return;
+    buc.started = 1;
+    buc.on = buc.fan = time(NULL);
+    for (i = 0; i < 4; i++) {
+        buc.par[P_HT + i] = ht[i];                    buc.par[P_CANCEL + P_HT + i] = ht[i] - 5;
+        put(buc.par + P_LV + 2 * i, 2, lv[i]);        put(buc.par + P_CANCEL + P_LV + 2 * i, 2, lv[i] + 10);
+        put(buc.par + P_HV + 2 * i, 2, hv[i]);        put(buc.par + P_CANCEL + P_HV + 2 * i, 2, hv[i] - 10);
+        put(buc.par + P_OC + 2 * i, 2, oc[i]);        put(buc.par + P_CANCEL + P_OC + 2 * i, 2, oc[i] - 5);
+    }
+    put(buc.par + P_PWRLIM, 2, 450);
+    buc.par[P_VSWR] = 20;
+    put(buc.par + P_VSWRMASK, 2, 300);
+    buc.par[P_FANSTART] = 40; buc.par[P_FANSTOP] = 35; buc.par[P_FANCTRL] = 45;
+    buc.par[P_DUTYMAX] = 100; buc.par[P_DUTYMIN] = 20; buc.par[P_RATIO] = 5;
+    put(buc.par + P_FANLIFE, 4, 3000000);
+    for (i = 0; i < 3; i++)   /* sensor offsets 0.0 and gains 1.0, as singles */
+        put(buc.par + P_SENSOR + 8 * i + 4, 4, 0x3F800000);
+    buc.ver[0][0] = buc.ver[1][0] = 1;
+    buc.pwcls = 40;
+}
+
+/* Output power in tenths of dBm: rated 43.0 dBm less the attenuator; the detector's floor when off. */
+static int power(void) { return buc.tx ? 430 - 5 * buc.att : -300; }
+
+/* Temperatures in deg.C: TEMP1 (PS), TEMP2 (HPA), TEMP3 (M&C), TEMP4; the HPA heats with its output. */
+static int hpa_heat(void) { return buc.tx ? 35 - buc.att / 4 : 0; }
+
+static int duty(void)
+{
+    int t = 30 + hpa_heat(), d;
+
+    if (buc.fanmode)
+        return buc.fanduty;
+    if (t < (signed char)buc.par[P_FANSTOP] || (t < (signed char)buc.par[P_FANSTART] && !buc.tx))
+        return 0;
+    d = buc.par[P_DUTYMIN] + (t - (signed char)buc.par[P_FANCTRL]) * buc.par[P_RATIO];
+    if (d < buc.par[P_DUTYMIN]) d = buc.par[P_DUTYMIN];
+    return d > buc.par[P_DUTYMAX] ? buc.par[P_DUTYMAX] : d;
+}
+
+static int temp(int ch)
+{
+    switch (ch) {
+    case 0: return 28 + (buc.tx ? 6 : 0);
+    case 1: return 30 + hpa_heat() - duty() / 10;
+    case 2: return 33;
+    default: return 26;
+    }
+}
+
+/* Supply voltages in tenths of a Volt: CH1 (DC input) sags with the PA drawing, CH2..CH4. */
+static int volt(int ch) { static const short v[4] = {240, 120, 50, 50}; return v[ch] - (ch == 0 && buc.tx ? 4 : 0); }
+
+/* Drain currents in tenths of an Amp: IDS1 (HPA) follows the output power, IDS2 the driver. */
+static int ids(int ch) { return !buc.tx ? 0 : ch == 0 ? 36 - buc.att / 2 : ch == 1 ? 12 : 0; }
+
+static u32 minutes(time_t since) { return (u32)((time(NULL) - since) / 60); }
+
+/* Raises an alarm past its Detect threshold, and clears it back past its Cancel one. */
+static void hyst(int a, int value, int detect, int cancel, int high)
+{
+    if (high ? value >= detect : value <= detect)
+        buc.alm[a] = 1;
+    else if (high ? value <= cancel : value >= cancel)
+        buc.alm[a] = 0;
+}
+
+/* Works the alarms out from the state, and latches them into the log. */
+static void update(void)
+{
+    u8 *c = buc.par + P_CANCEL;
+    int i, sum = 0;
+
+    start();
+    buc.alm[A_PLL] = buc.pllref == 1;  /* no external reference reaches the stand-in */
+    buc.alm[A_OVERPWR] = buc.tx && power() > sget(buc.par + P_PWRLIM, 2);
+    buc.alm[A_FANLIFE] = minutes(buc.fan) >= get(buc.par + P_FANLIFE, 4);
+    for (i = 0; i < 3; i++)
+        hyst(A_TEMP1 + i, temp(i), (signed char)buc.par[P_HT + i], (signed char)c[P_HT + i], 1);
+    buc.alm[A_TEMP] = buc.alm[A_TEMP1] | buc.alm[A_TEMP2] | buc.alm[A_TEMP3];
+    hyst(A_DC1, volt(0), sget(buc.par + P_LV, 2), sget(c + P_LV, 2), 0);
+    if (!buc.alm[A_DC1])
+        hyst(A_DC1, volt(0), sget(buc.par + P_HV, 2), sget(c + P_HV, 2), 1);
+    buc.alm[A_DC] = buc.alm[A_DC1];
+    for (i = 0; i < 4; i++)
+        hyst(A_CUR1 + i, ids(i), sget(buc.par + P_OC + 2 * i, 2), sget(c + P_OC + 2 * i, 2), 1);
+    buc.alm[A_CUR] = buc.alm[A_CUR1] | buc.alm[A_CUR2] | buc.alm[A_CUR3] | buc.alm[A_CUR4];
+    for (i = 1; i < NALM; i++)
+        sum |= buc.alm[i];
+    buc.alm[A_SUM] = sum;
+    for (i = 0; i < NALM; i++)
+        buc.log[i] |= buc.alm[i];
+}
+
+/* ---- User commands ---- */
+
+/* Reply: PA status (1: 1 ON), PA power (2, signed tenths dBm), temperature max (1, signed deg.C),
+ * step attenuator (1, 0.5 dB steps), band filter (1: 0 Standard, 1 Universal), PLL reference
+ * (1: 0 Internal, 1 External), LED (1: 1 Enable), Ext.Mute control (1: 1 Enable), OFF selector
+ * (1: 0 Open, 1 Short): the nine fields of the CSV header Hdr1. */
+u8 GENBUC_GSYSSTATUS(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    int t = temp(0) > temp(1) ? temp(0) : temp(1);
+
+    update();
+    p2[0] = buc.tx;
+    put(p2 + 1, 2, power());
+    p2[3] = temp(2) > t ? temp(2) : t;
+    p2[4] = buc.att; p2[5] = buc.band; p2[6] = buc.pllref; p2[7] = buc.led;
+    p2[8] = buc.emute; p2[9] = buc.offsel;
+    return 0;
+}
+
+/* p3: 1 TX on, 0 off. */
+u8 GENBUC_SPAONOFF(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    if (p3 > 1) return ERR;
+    update(); buc.tx = p3; update();
+    return 0;
+}
+
+/* p3: the BUC address, 0..15. */
+u8 GENBUC_SBUCADR(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    if (p3 > 15) return ERR;
+    update(); buc.adr = p3;
+    return 0;
+}
+
+/* p3: the step attenuator in 0.5 dB steps (the index of cmbSatt). */
+u8 GENBUC_SATTGAIN(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    if (p3 > 60) return ERR;
+    update(); buc.att = p3; update();
+    return 0;
+}
+
+/* p3: 0 Standard, 1 Universal. */
+u8 GENBUC_SBANDFILT(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    if (p3 > 1) return ERR;
+    update(); buc.band = p3;
+    return 0;
+}
+
+/* p3: 0 Internal, 1 External. */
+u8 GENBUC_SPLLREF(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    if (p3 > 1) return ERR;
+    update(); buc.pllref = p3; update();
+    return 0;
+}
+
+/* p3: 1 Enable, 0 Disable. */
+u8 GENBUC_SLEDONOFF(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    if (p3 > 1) return ERR;
+    update(); buc.led = p3;
+    return 0;
+}
+
+/* p3: Transmit On/Off Control, 1 Enable, 0 Disable; p4: "TX ON" in it, 0 Open, 1 Short. */
+u8 GENBUC_SEXTPSONOFF(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    if (p3 > 1 || p4 > 1) return ERR;
+    update(); buc.emute = p3; buc.offsel = p4;
+    return 0;
+}
+
+/* Resets the fan's operation timer (ResetTimer). */
+u8 GENBUC_RFANSTATUS(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    update(); buc.fan = time(NULL); update();
+    return 0;
+}
+
+/* Reply: the NALM alarm flags (1 each, 1 = alarm), then the total operation time (4, minutes). */
+u8 GENBUC_GSYSALARM(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    update();
+    memcpy(p2, buc.alm, NALM);
+    put(p2 + NALM, 4, minutes(buc.on));
+    return 0;
+}
+
+/* Reply: the latched alarm flags, in GSYSALARM's order. */
+u8 GENBUC_GALARMLOG(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    update();
+    memcpy(p2, buc.log, NALM);
+    return 0;
+}
+
+/* Clears the latched alarms. */
+u8 GENBUC_RALARMLOG(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    update();
+    memset(buc.log, 0, NALM);
+    return 0;
+}
+
+/* Reply: the BUC address (1). */
+u8 GENBUC_GBUCADR(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    update();
+    p2[0] = buc.adr;
+    return 0;
+}
+
+/* info: a buffer that receives the BUC information text, zero-terminated; reply: power class (2). */
+u8 GENBUC_GBUCINFO(u8 *p1, u8 *p2, u8 *info, u32 p4, u32 p5, u32 p6)
+{
+    update();
+    strcpy((char *)info, buc.info);
+    put(p2, 2, buc.pwcls);
+    return 0;
+}
+
+/* Reply: active version (major 1, minor 1), active selection (1: bank 1 or 2), then the same for
+ * the deactive bank. */
+u8 GENBUC_GSOFTWAREVER_EX(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    int i;
+
+    update();
+    for (i = 0; i < 2; i++) {
+        int bank = i == 0 ? buc.active : !buc.active;
+        p2[3 * i] = buc.ver[bank][0];
+        p2[3 * i + 1] = buc.ver[bank][1];
+        p2[3 * i + 2] = bank + 1;
+    }
+    return 0;
+}
+
+/* p3: 1 enters the software update mode (a new file is awaited), 0 leaves it. */
+u8 GENBUC_PROG_UPDATE(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    if (p3 > 1) return ERR;
+    update(); buc.updating = p3; buc.received = 0;
+    return 0;
+}
+
+/* path: the file to send, in the update mode; a missing or empty file is an error. */
+u8 GENBUC_SENDFILE(u8 *p1, u8 *p2, const char *path, u32 p4, u32 p5, u32 p6)
+{
+    FILE *f;
+    int c;
+
+    update();
+    if (!buc.updating || path == NULL || (f = fopen(path, "rb")) == NULL)
+        return ERR;
+    buc.size = 0; buc.sum = 0;
+    while ((c = fgetc(f)) != EOF) {
+        buc.size++;
+        buc.sum += c;
+    }
+    fclose(f);
+    buc.received = buc.size > 0;
+    return buc.received ? 0 : ERR;
+}
+
+/* Reply: received (1: 1 yes), the file's size (4, bytes) and byte sum (2). */
+u8 GENBUC_STATUSFILE(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    update();
+    p2[0] = buc.received;
+    put(p2 + 1, 4, buc.received ? buc.size : 0);
+    put(p2 + 5, 2, buc.received ? buc.sum : 0);
+    return 0;
+}
+
+/* Restarts the BUC: a received file becomes the running software, in the other bank, one minor
+ * version on. */
+u8 GENBUC_BUC_RST(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    update();
+    if (buc.received) {
+        buc.ver[!buc.active][0] = buc.ver[buc.active][0];
+        buc.ver[!buc.active][1] = buc.ver[buc.active][1] + 1;
+        buc.active = !buc.active;
+    }
+    buc.updating = buc.received = 0;
+    return 0;
 }
