@@ -623,4 +623,101 @@ Partial Public Class BMIP
 
     End Sub
 
+    ''' <summary>
+    ''' The Alarm&amp;Monitor page's rows: flag i of GSYSALARM and GALARMLOG is shown on the labels
+    ''' whose names end in Mid(AlmRow, i + 1, 1), Alm3x now and Alm4x latched.
+    ''' </summary>
+    Const AlmRow = "0123456789ABCDEFGH"
+
+    Private Function AlmLabel(ByVal column As Integer, ByVal i As Integer) As Label
+        Return Me.Controls.Find("Alm" & column & Mid(AlmRow, i + 1, 1), True)(0)
+    End Function
+
+    Private Sub GetAlarm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetAlarm.Click
+        If SendCmd(&HC) = False Then Exit Sub
+        For i As Integer = 0 To Len(AlmRow) - 1
+            ShowAlm(AlmLabel(3, i), i)
+        Next
+    End Sub
+
+    Private Sub GetAlmLog_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetAlmLog.Click
+        If SendCmd(&HDA) = False Then Exit Sub
+        For i As Integer = 0 To Len(AlmRow) - 1
+            ShowAlm(AlmLabel(4, i), i)
+        Next
+    End Sub
+
+    Private Sub btnRlutch2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRlutch2.Click
+        If SendCmd(&HDB) = False Then Exit Sub
+        For i As Integer = 0 To Len(AlmRow) - 1
+            AlmLabel(4, i).Text = " Normal"
+            AlmLabel(4, i).BackColor = Color.Silver
+        Next
+    End Sub
+
+    Private Sub btn_GetFanStat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_GetFanStat.Click
+        If SendCmd(&H8) = False Then Exit Sub
+        txtDuty.Text = RefDLL.intP2(0)
+        ShowAlm(Alm25, 1)
+        txtOpTime2.Text = RdVal(2, 4)
+    End Sub
+
+    Private Sub btnGetPowSt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetPowSt.Click
+        If SendCmd(&H1) = True Then txtGPST1.Text = IIf(RefDLL.intP2(0) = 1, "ON", "OFF")
+    End Sub
+
+    ''' <summary>
+    ''' Reads GTEMP_CH into the given fields, TEMP1 first.
+    ''' </summary>
+    Private Function GetTemps(ByVal ParamArray fields() As TextBox) As Boolean
+        If SendCmd(&HA) = False Then Return False
+        For i As Integer = 0 To fields.Length - 1
+            fields(i).Text = RdVal(i, 1, True)
+        Next
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Reads GIDSRAWDATA into the given fields (Amp), IDS1 first.
+    ''' </summary>
+    Private Function GetIDS(ByVal ParamArray fields() As TextBox) As Boolean
+        If SendCmd(&HE5) = False Then Return False
+        For i As Integer = 0 To fields.Length - 1
+            fields(i).Text = Format(RdVal(2 * i, 2) / 10, "0.0")
+        Next
+        Return True
+    End Function
+
+    Private Sub btnGMon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGMon.Click
+
+        GetTemps(txtTMP1, txtTMP2, txtTMP3, txtTMP4)
+        If SendCmd(&H9) = True Then
+            txtPS1.Text = Format(RdVal(0, 2) / 10, "0.0")
+            txtPS2.Text = Format(RdVal(2, 2) / 10, "0.0")
+            txtPS3.Text = Format(RdVal(4, 2) / 10, "0.0")
+            txtPS4.Text = Format(RdVal(6, 2) / 10, "0.0")
+        End If
+        If SendCmd(&HB) = True Then
+            txtPW1s.Text = Format(RdVal(0, 2, True) / 10, "0.0")
+            txtPW2s.Text = Format(RdVal(2, 2, True) / 10, "0.0")
+        End If
+        GetIDS(TextIDS1, TextIDS2, TextIDS3, TextIDS4)
+
+    End Sub
+
+    Private Sub btnRepeat2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRepeat2.Click
+        GetAlarm_Click(sender, e)
+        GetAlmLog_Click(sender, e)
+        btn_GetFanStat_Click(sender, e)
+        btnGetPowSt_Click(sender, e)
+        btnGMon_Click(sender, e)
+    End Sub
+
+    ''' <summary>
+    ''' The temperature alarms' labels and flags show the temperatures behind those alarms.
+    ''' </summary>
+    Private Sub TempAlarm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Alm37.Click, Alm38.Click, Alm39.Click, Alm3A.Click, Alm47.Click, Alm48.Click, Alm49.Click, Alm4A.Click, Label39.Click, Label52.Click, Label53.Click, Label68.Click
+        GetTemps(txtTMP1, txtTMP2, txtTMP3)
+    End Sub
+
 End Class

@@ -277,6 +277,58 @@ u8 GENBUC_RALARMLOG(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
     return 0;
 }
 
+/* Reply: fan duty cycle (1, %), fan lifetime alarm (1, 1 = alarm), the fan's operation time (4, minutes). */
+u8 GENBUC_GFANSTATUS(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    update();
+    p2[0] = duty();
+    p2[1] = buc.alm[A_FANLIFE];
+    put(p2 + 2, 4, minutes(buc.fan));
+    return 0;
+}
+
+/* Reply: TEMP1 (PS), TEMP2 (HPA), TEMP3 (M&C), TEMP4 (1 each, signed deg.C). */
+u8 GENBUC_GTEMP_CH(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    int i;
+
+    update();
+    for (i = 0; i < 4; i++)
+        p2[i] = temp(i);
+    return 0;
+}
+
+/* Reply: PS voltage monitors 1..4 (2 each, tenths of a Volt). */
+u8 GENBUC_GPSOUT_CH(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    int i;
+
+    update();
+    for (i = 0; i < 4; i++)
+        put(p2 + 2 * i, 2, volt(i));
+    return 0;
+}
+
+/* Reply: output power Fwd, then Rev (2 each, signed tenths dBm); Rev is 20 dB below Fwd. */
+u8 GENBUC_GPAPWR(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    update();
+    put(p2, 2, power());
+    put(p2 + 2, 2, buc.tx ? power() - 200 : power());
+    return 0;
+}
+
+/* Reply: IDS monitors 1..4 (2 each, tenths of an Amp). */
+u8 GENBUC_GIDSRAWDATA(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    int i;
+
+    update();
+    for (i = 0; i < 4; i++)
+        put(p2 + 2 * i, 2, ids(i));
+    return 0;
+}
+
 /* Reply: the BUC address (1). */
 u8 GENBUC_GBUCADR(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
 {

@@ -34,6 +34,11 @@ Module Ui
         Return said
     End Function
 
+    ''' <summary>Clicks a control that has no PerformClick, such as a label.</summary>
+    Sub ClickOn(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
     ''' <summary>Opens the menu as the program starts it.</summary>
     Function OpenMenu() As frm_MENU
         Menu().Show()
