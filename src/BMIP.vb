@@ -720,4 +720,148 @@ Partial Public Class BMIP
         GetTemps(txtTMP1, txtTMP2, txtTMP3)
     End Sub
 
+    ''' <summary>
+    ''' A numeric argument from a field's text: StoUS's two's complement in two bytes, 0 for a
+    ''' blank or non-numeric field.
+    ''' </summary>
+    Private Function Arg(ByVal text As String) As UInteger
+        Return CUInt("&H" & RefDLL.StoUS(text, 2))
+    End Function
+
+    ''' <summary>
+    ''' The data bytes of fields, in the order given, high byte first: field k takes
+    ''' widths(k Mod widths.Length) bytes (-4 for a single) and is scaled by scales(k Mod
+    ''' scales.Length) (10 for tenths); a ComboBox gives the index of its text. Signed values are
+    ''' written by StoUS in two's complement.
+    ''' </summary>
+    Private Function Pack(ByVal widths() As Integer, ByVal scales() As Integer, ByVal ParamArray fields() As Control) As Byte()
+
+        Dim data As New List(Of Byte)
+        Dim n As Integer
+
+        For k As Integer = 0 To fields.Length - 1
+            n = widths(k Mod widths.Length)
+            If n = -4 Then
+                Dim b() As Byte = BitConverter.GetBytes(CSng(Val(fields(k).Text)))
+                Array.Reverse(b)
+                data.AddRange(b)
+                Continue For
+            End If
+            If TypeOf fields(k) Is ComboBox Then
+                TmpUSint = CType(fields(k), ComboBox).Items.IndexOf(fields(k).Text) And &HFF
+            ElseIf n = 4 Then
+                TmpUSint = CUInt(Val(fields(k).Text))
+            Else
+                TmpUSint = CUInt("&H" & RefDLL.StoUS(Val(fields(k).Text) * scales(k Mod scales.Length), n))
+            End If
+            For i As Integer = n - 1 To 0 Step -1
+                data.Add((TmpUSint >> (8 * i)) And &HFF)
+            Next
+        Next
+
+        Return data.ToArray()
+    End Function
+
+    ''' <summary>
+    ''' Shows the reply in fields, in Pack's layout: the inverse of Pack.
+    ''' </summary>
+    Private Sub Unpack(ByVal widths() As Integer, ByVal scales() As Integer, ByVal ParamArray fields() As Control)
+
+        Dim pos As Integer = 0
+        Dim n As Integer
+
+        For k As Integer = 0 To fields.Length - 1
+            n = widths(k Mod widths.Length)
+            If n = -4 Then
+                Dim b(3) As Byte
+                Array.Copy(RefDLL.intP2, pos, b, 0, 4)
+                Array.Reverse(b)
+                fields(k).Text = BitConverter.ToSingle(b, 0)
+                pos += 4
+                Continue For
+            End If
+            TmpDbl = RdVal(pos, n, n < 4)
+            If TypeOf fields(k) Is ComboBox Then
+                fields(k).Text = CType(fields(k), ComboBox).Items(TmpDbl)
+            ElseIf scales(k Mod scales.Length) = 10 Then
+                fields(k).Text = Format(TmpDbl / 10, "0.0")
+            Else
+                fields(k).Text = TmpDbl
+            End If
+            pos += n
+        Next
+
+    End Sub
+
+    Private Sub btn_TMP_CMP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_TMP_CMP.Click
+        GetTemps(txtTEMP1, txtTEMP2, txtTEMP3)
+    End Sub
+
+    Private Sub btn_Pmon_CMP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Pmon_CMP.Click
+        If SendCmd(&HD0) = True Then Unpack({2}, {1, 1, 10, 10, 10, 10}, txtDet11, txtDet21, txtDet12, txtDet22, txtDet13, txtDet23)
+    End Sub
+
+    ''' <summary>
+    ''' GDACCORR/SDACCORR and GDACTABLE/SDACTABLE serve both pages: the first argument is 0 for the
+    ''' VVAs (Compensation) and 1 for the VGSs (Compensation VGS).
+    ''' </summary>
+    Private Sub btn_VVA_CMP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_VVA_CMP.Click
+        If SendCmd(&HE0, 0) = True Then Unpack({1, 2, 2}, {1}, cmbVVA1, txtVVA01, txtVVA11, cmbVVA2, txtVVA02, txtVVA12)
+    End Sub
+
+    Private Sub btn_sVVA_CMP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_sVVA_CMP.Click
+        SendCmd(&HE1, 0, data:=Pack({1, 2, 2}, {1}, cmbVVA1, txtVVA01, txtVVA11, cmbVVA2, txtVVA02, txtVVA12))
+    End Sub
+
+    Private Sub btnVvaTbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVvaTbl.Click
+        If SendCmd(&HE3, 0) = True Then Unpack({1, 2, 2}, {1}, Ttbl00, Vtbl10, Vtbl20, Ttbl01, Vtbl11, Vtbl21, Ttbl02, Vtbl12, Vtbl22, Ttbl03, Vtbl13, Vtbl23, Ttbl04, Vtbl14, Vtbl24)
+    End Sub
+
+    Private Sub btnsVvaTbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsVvaTbl.Click
+        SendCmd(&HE4, 0, data:=Pack({1, 2, 2}, {1}, Ttbl00, Vtbl10, Vtbl20, Ttbl01, Vtbl11, Vtbl21, Ttbl02, Vtbl12, Vtbl22, Ttbl03, Vtbl13, Vtbl23, Ttbl04, Vtbl14, Vtbl24))
+    End Sub
+
+    Private Sub btn_VCAP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_VCAP.Click
+        If SendCmd(&HE7) = True Then Unpack({1, 2}, {1, 10}, txtVARCAP, txtVARCAPc)
+    End Sub
+
+    Private Sub btn_sVCAP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_sVCAP.Click
+        SendCmd(&HE6, Arg(txtVARCAP.Text))
+    End Sub
+
+    Private Sub btnGPTbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGPTbl.Click
+        If SendCmd(&HD1, Arg(cmbFrq.Text)) = True Then Unpack({1}, {1, 10, 10}, Ttbl0, Ptbl00, Ptbl10, Ttbl1, Ptbl01, Ptbl11, Ttbl2, Ptbl02, Ptbl12)
+    End Sub
+
+    Private Sub btnsGPTbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsGPTbl.Click
+        SendCmd(&HD2, Arg(cmbFrq.Text), data:=Pack({1}, {1, 10, 10}, Ttbl0, Ptbl00, Ptbl10, Ttbl1, Ptbl01, Ptbl11, Ttbl2, Ptbl02, Ptbl12))
+    End Sub
+
+    Private Sub btn_FTable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_FTable.Click
+        If SendCmd(&HD3, Arg(cmbFrq.Text)) = True Then txtFrq.Text = RdVal(0, 2)
+    End Sub
+
+    Private Sub btn_sFTable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_sFTable.Click
+        SendCmd(&HD4, Arg(cmbFrq.Text), Arg(txtFrq.Text))
+    End Sub
+
+    Private Sub btnPoly_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPoly.Click
+        If SendCmd(&HD7) = True Then Unpack({-4}, {1}, a00, a10, a01, a11, a02, a12, a03, a13, a04, a14, a05, a15)
+    End Sub
+
+    Private Sub btnsPoly_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsPoly.Click
+        SendCmd(&HD8, data:=Pack({-4}, {1}, a00, a10, a01, a11, a02, a12, a03, a13, a04, a14, a05, a15))
+    End Sub
+
+    Private Sub btnRepeat3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRepeat3.Click
+        btn_TMP_CMP_Click(sender, e)
+        btn_Pmon_CMP_Click(sender, e)
+        btn_VVA_CMP_Click(sender, e)
+        btnVvaTbl_Click(sender, e)
+        btn_VCAP_Click(sender, e)
+        btnGPTbl_Click(sender, e)
+        btn_FTable_Click(sender, e)
+        btnPoly_Click(sender, e)
+    End Sub
+
 End Class

@@ -10,6 +10,7 @@
  */
 #include <netdb.h>
 #include <stdio.h>
+#include <stdlib.h>
 #include <string.h>
 #include <sys/stat.h>
 #include <time.h>
@@ -45,8 +46,8 @@ u8 GENBUC_Config(const char *host, const char *com, u32 link, u32 adr, u32 p5, u
 enum { A_SUM, A_PLL, A_NEGV, A_OVERPWR, A_FANROT, A_FANLIFE, A_VSWR, A_TEMP, A_TEMP1, A_TEMP2,
        A_TEMP3, A_DC, A_DC1, A_CUR, A_CUR1, A_CUR2, A_CUR3, A_CUR4, NALM };
 
-/* Offsets into the threshold block par[], in GPARAMVAL's layout. */
-enum { P_HT = 0, P_LV = 4, P_HV = 12, P_OC = 20, P_CANCEL = 28, P_PWRLIM = 56, P_VSWR = 58,
+/* Offsets into the threshold block par[], in GPARAMVAL's layout; the Detect/Cancel rows by thr(). */
+enum { P_PWRLIM = 56, P_VSWR = 58,
        P_VSWRMASK = 59, P_FANSTART = 61, P_FANSTOP = 62, P_FANCTRL = 63, P_DUTYMAX = 64,
        P_DUTYMIN = 65, P_RATIO = 66, P_FANLIFE = 67, P_SENSOR = 71, P_SEL = 95, NPAR = 99 };
 
@@ -56,6 +57,11 @@ static struct {
     u8 fanmode, fanduty;       /* 0 auto, 1 fixed duty (%) */
     u8 alm[NALM], log[NALM];   /* alarms now, and latched until RALARMLOG */
     u8 par[NPAR];
+    u8 daccorr[2][10], dactab[2][25]; /* VVA (0) and VGS (1): GDACCORR's and GDACTABLE's layouts */
+    u8 cap;                    /* variable capacitor's state 0..31 */
+    u8 comptab[16][9];         /* power offset table by address, GPACOMPTABLE's layout */
+    u16 freq[16];              /* frequency table by address, MHz */
+    u8 poly[48];               /* power monitor polynomials, GPAPOLYTABLE's layout */
     time_t on, fan;            /* power-on time, the fan timer's start */
     char info[256];
     u16 pwcls;
@@ -67,6 +73,13 @@ static struct {
 static u32 get(const u8 *p, int n) { u32 v = 0; while (n--) v = v << 8 | *p++; return v; }
 static void put(u8 *p, int n, u32 v) { while (n--) { p[n] = v & 0xFF; v >>= 8; } }
 static int sget(const u8 *p, int n) { u32 v = get(p, n); return n == 1 ? (signed char)v : n == 2 ? (short)v : (int)v; }
+static float fget(const u8 *p) { union { u32 u; float f; } x; x.u = get(p, 4); return x.f; }
+static void fput(u8 *p, float f) { union { u32 u; float f; } x; x.f = f; put(p, 4, x.u); }
+
+/* Threshold rows 0..15 (High Temp 1-4, Low Voltage 1-4, High Voltage 1-4, Over Current 1-4):
+ * the offset of the Detect (cancel 0) or Cancel (1) value; High Temp takes 1 byte, the others 2. */
+static int thr(int row, int cancel) { return row < 4 ? 2 * row + cancel : 8 + 4 * (row - 4) + 2 * cancel; }
+static int thval(int row, int cancel) { return sget(buc.par + thr(row, cancel), row < 4 ? 1 : 2); }
 
 /* Sets the defaults at power-on: nothing alarms with them. */
 static void start(void)
@@ -80,10 +93,10 @@ static void start(void)
     buc.started = 1;
     buc.on = buc.fan = time(NULL);
     for (i = 0; i < 4; i++) {
-        buc.par[P_HT + i] = ht[i];                    buc.par[P_CANCEL + P_HT + i] = ht[i] - 5;
-        put(buc.par + P_LV + 2 * i, 2, lv[i]);        put(buc.par + P_CANCEL + P_LV + 2 * i, 2, lv[i] + 10);
-        put(buc.par + P_HV + 2 * i, 2, hv[i]);        put(buc.par + P_CANCEL + P_HV + 2 * i, 2, hv[i] - 10);
-        put(buc.par + P_OC + 2 * i, 2, oc[i]);        put(buc.par + P_CANCEL + P_OC + 2 * i, 2, oc[i] - 5);
+        buc.par[thr(i, 0)] = ht[i];                   buc.par[thr(i, 1)] = ht[i] - 5;
+        put(buc.par + thr(4 + i, 0), 2, lv[i]);       put(buc.par + thr(4 + i, 1), 2, lv[i] + 10);
+        put(buc.par + thr(8 + i, 0), 2, hv[i]);       put(buc.par + thr(8 + i, 1), 2, hv[i] - 10);
+        put(buc.par + thr(12 + i, 0), 2, oc[i]);      put(buc.par + thr(12 + i, 1), 2, oc[i] - 5);
     }
     put(buc.par + P_PWRLIM, 2, 450);
     buc.par[P_VSWR] = 20;
@@ -95,6 +108,15 @@ static void start(void)
         put(buc.par + P_SENSOR + 8 * i + 4, 4, 0x3F800000);
     buc.ver[0][0] = buc.ver[1][0] = 1;
     buc.pwcls = 40;
+    for (i = 0; i < 5; i++)   /* unused temperatures are 127 */
+        buc.dactab[0][5 * i] = buc.dactab[1][5 * i] = 127;
+    for (i = 0; i < 16; i++) { /* power offsets at -40, +25 and +60 degC */
+        buc.comptab[i][0] = -40; buc.comptab[i][3] = 25; buc.comptab[i][6] = 60;
+    }
+    for (i = 0; i < 2; i++) { /* power = DATA / 40 - 40 dBm, Fwd and Rev */
+        fput(buc.poly + 4 * i, -40);
+        fput(buc.poly + 8 + 4 * i, 0.025f);
+    }
 }
 
 /* Output power in tenths of dBm: rated 43.0 dBm less the attenuator; the detector's floor when off. */
@@ -146,7 +168,6 @@ static void hyst(int a, int value, int detect, int cancel, int high)
 /* Works the alarms out from the state, and latches them into the log. */
 static void update(void)
 {
-    u8 *c = buc.par + P_CANCEL;
     int i, sum = 0;
 
     start();
@@ -154,14 +175,14 @@ static void update(void)
     buc.alm[A_OVERPWR] = buc.tx && power() > sget(buc.par + P_PWRLIM, 2);
     buc.alm[A_FANLIFE] = minutes(buc.fan) >= get(buc.par + P_FANLIFE, 4);
     for (i = 0; i < 3; i++)
-        hyst(A_TEMP1 + i, temp(i), (signed char)buc.par[P_HT + i], (signed char)c[P_HT + i], 1);
+        hyst(A_TEMP1 + i, temp(i), thval(i, 0), thval(i, 1), 1);
     buc.alm[A_TEMP] = buc.alm[A_TEMP1] | buc.alm[A_TEMP2] | buc.alm[A_TEMP3];
-    hyst(A_DC1, volt(0), sget(buc.par + P_LV, 2), sget(c + P_LV, 2), 0);
+    hyst(A_DC1, volt(0), thval(4, 0), thval(4, 1), 0);
     if (!buc.alm[A_DC1])
-        hyst(A_DC1, volt(0), sget(buc.par + P_HV, 2), sget(c + P_HV, 2), 1);
+        hyst(A_DC1, volt(0), thval(8, 0), thval(8, 1), 1);
     buc.alm[A_DC] = buc.alm[A_DC1];
     for (i = 0; i < 4; i++)
-        hyst(A_CUR1 + i, ids(i), sget(buc.par + P_OC + 2 * i, 2), sget(c + P_OC + 2 * i, 2), 1);
+        hyst(A_CUR1 + i, ids(i), thval(12 + i, 0), thval(12 + i, 1), 1);
     buc.alm[A_CUR] = buc.alm[A_CUR1] | buc.alm[A_CUR2] | buc.alm[A_CUR3] | buc.alm[A_CUR4];
     for (i = 1; i < NALM; i++)
         sum |= buc.alm[i];
@@ -410,5 +431,152 @@ u8 GENBUC_BUC_RST(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
         buc.active = !buc.active;
     }
     buc.updating = buc.received = 0;
+    return 0;
+}
+
+/* ---- Service commands ---- */
+
+/* Reply, Fwd then Rev in each row: DATA (2, detector counts 0..4095), RAW (2, signed tenths dBm),
+ * CALC (2, signed tenths dBm: GPAPOLYTABLE's polynomial of DATA). */
+u8 GENBUC_GPARAWPOWER(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    int i, k;
+
+    update();
+    for (i = 0; i < 2; i++) {
+        int raw = i == 0 || !buc.tx ? power() : power() - 200;
+        int data = 4 * (raw + 400);
+        float y = 0, x = 1;
+
+        data = data < 0 ? 0 : data > 4095 ? 4095 : data;
+        for (k = 0; k < 6; k++, x *= data)
+            y += fget(buc.poly + 8 * k + 4 * i) * x;
+        put(p2 + 2 * i, 2, data);
+        put(p2 + 4 + 2 * i, 2, raw);
+        put(p2 + 8 + 2 * i, 2, (int)(y * 10 + (y < 0 ? -0.5f : 0.5f)));
+    }
+    return 0;
+}
+
+/* p3: the frequency table's address 0..15; reply: three rows of TEMP # (1, signed deg.C), Fwd and
+ * Rev offsets (1 each, signed tenths dB, within 5.0 dB). */
+u8 GENBUC_GPACOMPTABLE(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    if (p3 > 15) return ERR;
+    update();
+    memcpy(p2, buc.comptab[p3], 9);
+    return 0;
+}
+
+/* p3: address 0..15; p1: GPACOMPTABLE's reply layout. */
+u8 GENBUC_SPACOMPTABLE(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    int i;
+
+    if (p3 > 15) return ERR;
+    for (i = 0; i < 3; i++)
+        if (abs((signed char)p1[3 * i + 1]) > 50 || abs((signed char)p1[3 * i + 2]) > 50) return ERR;
+    update();
+    memcpy(buc.comptab[p3], p1, 9);
+    return 0;
+}
+
+/* p3: address 0..15; reply: its frequency (2, MHz). */
+u8 GENBUC_GPAFREQTABLE(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    if (p3 > 15) return ERR;
+    update();
+    put(p2, 2, buc.freq[p3]);
+    return 0;
+}
+
+/* p3: address 0..15; p4: its frequency in MHz. */
+u8 GENBUC_SPAFREQTABLE(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    if (p3 > 15 || p4 > 0xFFFF) return ERR;
+    update();
+    buc.freq[p3] = p4;
+    return 0;
+}
+
+/* Reply: the coefficients a0..a5 of y = a0 + a1x + ... + a5x^5, a row each, Fwd then Rev (4 each,
+ * IEEE single). */
+u8 GENBUC_GPAPOLYTABLE(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    update();
+    memcpy(p2, buc.poly, 48);
+    return 0;
+}
+
+/* p1: GPAPOLYTABLE's reply layout. */
+u8 GENBUC_SPAPOLYTABLE(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    update();
+    memcpy(buc.poly, p1, 48);
+    return 0;
+}
+
+/* p3: 0 the VVAs, 1 the VGSs; reply: a row each for channels 1 and 2: Mode (1: 0 TBL, 1 EXT),
+ * ExtData (2, 0..4095), CmpData (2, 0..4095). */
+u8 GENBUC_GDACCORR(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    if (p3 > 1) return ERR;
+    update();
+    memcpy(p2, buc.daccorr[p3], 10);
+    return 0;
+}
+
+/* p3: 0 the VVAs, 1 the VGSs; p1: GDACCORR's reply layout. */
+u8 GENBUC_SDACCORR(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    int i;
+
+    if (p3 > 1) return ERR;
+    for (i = 0; i < 2; i++)
+        if (p1[5 * i] > 1 || get(p1 + 5 * i + 1, 2) > 4095 || get(p1 + 5 * i + 3, 2) > 4095) return ERR;
+    update();
+    memcpy(buc.daccorr[p3], p1, 10);
+    return 0;
+}
+
+/* p3: 0 the VVAs, 1 the VGSs; reply: rows Tp0..Tp4 of TEMP # (1, signed deg.C, 127 unused) and the
+ * DAC values of channels 1 and 2 (2 each, 0..4095). */
+u8 GENBUC_GDACTABLE(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    if (p3 > 1) return ERR;
+    update();
+    memcpy(p2, buc.dactab[p3], 25);
+    return 0;
+}
+
+/* p3: 0 the VVAs, 1 the VGSs; p1: GDACTABLE's reply layout. */
+u8 GENBUC_SDACTABLE(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    int i;
+
+    if (p3 > 1) return ERR;
+    for (i = 0; i < 5; i++)
+        if (get(p1 + 5 * i + 1, 2) > 4095 || get(p1 + 5 * i + 3, 2) > 4095) return ERR;
+    update();
+    memcpy(buc.dactab[p3], p1, 25);
+    return 0;
+}
+
+/* p3: the variable capacitor's state 0..31. */
+u8 GENBUC_SIFEQCAP(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    if (p3 > 31) return ERR;
+    update();
+    buc.cap = p3;
+    return 0;
+}
+
+/* Reply: the variable capacitor's state (1), and the Cs it switches in (2, tenths of pF): 0.5 pF
+ * and 0.1 pF a step. */
+u8 GENBUC_GIFEQCAP(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    update();
+    p2[0] = buc.cap;
+    put(p2 + 1, 2, 5 + buc.cap);
     return 0;
 }
