@@ -864,4 +864,25 @@ Partial Public Class BMIP
         btnPoly_Click(sender, e)
     End Sub
 
+    Private Sub btn_IDS_CMP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_IDS_CMP.Click
+        GetTemps(txtTEMP12, txtTEMP22, txtTEMP32)
+        GetIDS(txtIDS1, txtIDS2)
+    End Sub
+
+    Private Sub btn_VGS_CMP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_VGS_CMP.Click
+        If SendCmd(&HE0, 1) = True Then Unpack({1, 2, 2}, {1}, cmbVGS1, txtVGS01, txtVGS11, cmbVGS2, txtVGS02, txtVGS12)
+    End Sub
+
+    Private Sub btn_sVGS_CMP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_sVGS_CMP.Click
+        SendCmd(&HE1, 1, data:=Pack({1, 2, 2}, {1}, cmbVGS1, txtVGS01, txtVGS11, cmbVGS2, txtVGS02, txtVGS12))
+    End Sub
+
+    Private Sub btnVgsTbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVgsTbl.Click
+        If SendCmd(&HE3, 1) = True Then Unpack({1, 2, 2}, {1}, Ttbl10, Vtbl30, Vtbl40, Ttbl11, Vtbl31, Vtbl41, Ttbl12, Vtbl32, Vtbl42, Ttbl13, Vtbl33, Vtbl43, Ttbl14, Vtbl34, Vtbl44)
+    End Sub
+
+    Private Sub btnsVgsTbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsVgsTbl.Click
+        SendCmd(&HE4, 1, data:=Pack({1, 2, 2}, {1}, Ttbl10, Vtbl30, Vtbl40, Ttbl11, Vtbl31, Vtbl41, Ttbl12, Vtbl32, Vtbl42, Ttbl13, Vtbl33, Vtbl43, Ttbl14, Vtbl34, Vtbl44))
+    End Sub
+
 End Class
