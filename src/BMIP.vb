@@ -763,11 +763,11 @@ Partial Public Class BMIP
     End Function
 
     ''' <summary>
-    ''' Shows the reply in fields, in Pack's layout: the inverse of Pack.
+    ''' Shows the reply from byte pos on in fields, in Pack's layout: the inverse of Pack. pos is
+    ''' left past the last field.
     ''' </summary>
-    Private Sub Unpack(ByVal widths() As Integer, ByVal scales() As Integer, ByVal ParamArray fields() As Control)
+    Private Sub Unpack(ByRef pos As Integer, ByVal widths() As Integer, ByVal scales() As Integer, ByVal ParamArray fields() As Control)
 
-        Dim pos As Integer = 0
         Dim n As Integer
 
         For k As Integer = 0 To fields.Length - 1
@@ -798,7 +798,7 @@ Partial Public Class BMIP
     End Sub
 
     Private Sub btn_Pmon_CMP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Pmon_CMP.Click
-        If SendCmd(&HD0) = True Then Unpack({2}, {1, 1, 10, 10, 10, 10}, txtDet11, txtDet21, txtDet12, txtDet22, txtDet13, txtDet23)
+        If SendCmd(&HD0) = True Then Unpack(0, {2}, {1, 1, 10, 10, 10, 10}, txtDet11, txtDet21, txtDet12, txtDet22, txtDet13, txtDet23)
     End Sub
 
     ''' <summary>
@@ -806,7 +806,7 @@ Partial Public Class BMIP
     ''' VVAs (Compensation) and 1 for the VGSs (Compensation VGS).
     ''' </summary>
     Private Sub btn_VVA_CMP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_VVA_CMP.Click
-        If SendCmd(&HE0, 0) = True Then Unpack({1, 2, 2}, {1}, cmbVVA1, txtVVA01, txtVVA11, cmbVVA2, txtVVA02, txtVVA12)
+        If SendCmd(&HE0, 0) = True Then Unpack(0, {1, 2, 2}, {1}, cmbVVA1, txtVVA01, txtVVA11, cmbVVA2, txtVVA02, txtVVA12)
     End Sub
 
     Private Sub btn_sVVA_CMP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_sVVA_CMP.Click
@@ -814,7 +814,7 @@ Partial Public Class BMIP
     End Sub
 
     Private Sub btnVvaTbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVvaTbl.Click
-        If SendCmd(&HE3, 0) = True Then Unpack({1, 2, 2}, {1}, Ttbl00, Vtbl10, Vtbl20, Ttbl01, Vtbl11, Vtbl21, Ttbl02, Vtbl12, Vtbl22, Ttbl03, Vtbl13, Vtbl23, Ttbl04, Vtbl14, Vtbl24)
+        If SendCmd(&HE3, 0) = True Then Unpack(0, {1, 2, 2}, {1}, Ttbl00, Vtbl10, Vtbl20, Ttbl01, Vtbl11, Vtbl21, Ttbl02, Vtbl12, Vtbl22, Ttbl03, Vtbl13, Vtbl23, Ttbl04, Vtbl14, Vtbl24)
     End Sub
 
     Private Sub btnsVvaTbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsVvaTbl.Click
@@ -822,7 +822,7 @@ Partial Public Class BMIP
     End Sub
 
     Private Sub btn_VCAP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_VCAP.Click
-        If SendCmd(&HE7) = True Then Unpack({1, 2}, {1, 10}, txtVARCAP, txtVARCAPc)
+        If SendCmd(&HE7) = True Then Unpack(0, {1, 2}, {1, 10}, txtVARCAP, txtVARCAPc)
     End Sub
 
     Private Sub btn_sVCAP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_sVCAP.Click
@@ -830,7 +830,7 @@ Partial Public Class BMIP
     End Sub
 
     Private Sub btnGPTbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGPTbl.Click
-        If SendCmd(&HD1, Arg(cmbFrq.Text)) = True Then Unpack({1}, {1, 10, 10}, Ttbl0, Ptbl00, Ptbl10, Ttbl1, Ptbl01, Ptbl11, Ttbl2, Ptbl02, Ptbl12)
+        If SendCmd(&HD1, Arg(cmbFrq.Text)) = True Then Unpack(0, {1}, {1, 10, 10}, Ttbl0, Ptbl00, Ptbl10, Ttbl1, Ptbl01, Ptbl11, Ttbl2, Ptbl02, Ptbl12)
     End Sub
 
     Private Sub btnsGPTbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsGPTbl.Click
@@ -846,7 +846,7 @@ Partial Public Class BMIP
     End Sub
 
     Private Sub btnPoly_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPoly.Click
-        If SendCmd(&HD7) = True Then Unpack({-4}, {1}, a00, a10, a01, a11, a02, a12, a03, a13, a04, a14, a05, a15)
+        If SendCmd(&HD7) = True Then Unpack(0, {-4}, {1}, a00, a10, a01, a11, a02, a12, a03, a13, a04, a14, a05, a15)
     End Sub
 
     Private Sub btnsPoly_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsPoly.Click
@@ -864,13 +864,92 @@ Partial Public Class BMIP
         btnPoly_Click(sender, e)
     End Sub
 
+    ''' <summary>
+    ''' Gets (setting False) or sets the Threshold Parameter block, in GPARAMVAL's layout: Detect
+    ''' and Cancel row by row, the second column, the sensors' offsets and gains (singles), then the
+    ''' Temp sensor selection.
+    ''' </summary>
+    Private Sub Thresholds(ByVal setting As Boolean)
+
+        Dim groups()() As Control = {
+            New Control() {TH00, cTH00, TH01, cTH01, TH02, cTH02, TH03, cTH03},
+            New Control() {TH04, cTH04, TH05, cTH05, TH06, cTH06, TH07, cTH07, TH08, cTH08, TH09, cTH09,
+                           TH10, cTH10, TH11, cTH11, TH12, cTH12, TH13, cTH13, TH14, cTH14, TH15, cTH15},
+            New Control() {TH25, TH17, TH18, TH19, TH20, TH21, TH22, TH23, TH24, TH16},
+            New Control() {TH50, TH51, TH54, TH55, TH58, TH59},
+            New Control() {cmbTMP_FAN, cmbTMP_PA, cmbTMP_VVA, cmbTMP_VGS}}
+        Dim widths()() As Integer = {({1}), ({2}), ({2, 1, 2, 1, 1, 1, 1, 1, 1, 4}), ({-4}), ({1})}
+        Dim scales()() As Integer = {({1}), ({10}), ({10, 10, 10, 1, 1, 1, 1, 1, 1, 1}), ({1}), ({1})}
+        Dim data As New List(Of Byte)
+        Dim pos As Integer = 0
+
+        If setting = True Then
+            For g As Integer = 0 To groups.Length - 1
+                data.AddRange(Pack(widths(g), scales(g), groups(g)))
+            Next
+            SendCmd(&HDF, data:=data.ToArray())
+        ElseIf SendCmd(&HDE) = True Then
+            For g As Integer = 0 To groups.Length - 1
+                Unpack(pos, widths(g), scales(g), groups(g))
+            Next
+        End If
+
+    End Sub
+
+    Private Sub btnGetThresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetThresh.Click
+        Thresholds(False)
+    End Sub
+
+    Private Sub btnSetThresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetThresh.Click
+        Thresholds(True)
+    End Sub
+
+    Private Sub btncGetProdId_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncGetProdId.Click
+
+        ReDim RefDLL.ptrP3(256)
+        If SendCmd(&HFB, ptr3:=RefDLL.ptrP3) = False Then Exit Sub
+        ' The text comes back zero-terminated in the buffer.
+        buf = ""
+        For Each b As Byte In RefDLL.ptrP3
+            If b = 0 Then Exit For
+            buf = buf & Chr(b)
+        Next
+        txtcProd00.Text = buf
+        txtcProd04.Text = RdVal(0, 2)
+
+    End Sub
+
+    Private Sub btncSetProdId_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncSetProdId.Click
+        ReDim RefDLL.ptrP3(256)
+        RefDLL.Txt2Byte(Strings.Left(txtcProd00.Text, 256)).CopyTo(RefDLL.ptrP3, 0)
+        SendCmd(&HFC, p4:=Arg(txtcProd04.Text), ptr3:=RefDLL.ptrP3)
+    End Sub
+
+    Private Sub btnGetVersion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetVersion.Click
+        If SendCmd(&HFD) = False Then Exit Sub
+        txtVer00.Text = VerText(0)
+        txtVer10.Text = RefDLL.intP2(2)
+        txtVer01.Text = VerText(3)
+        txtVer11.Text = RefDLL.intP2(5)
+    End Sub
+
+    Private Sub btncBUCResart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncBUCResart.Click
+        SendCmd(&HFA)
+    End Sub
+
+    Private Sub btnRepeat4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRepeat4.Click
+        btnGetThresh_Click(sender, e)
+        btncGetProdId_Click(sender, e)
+        btnGetVersion_Click(sender, e)
+    End Sub
+
     Private Sub btn_IDS_CMP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_IDS_CMP.Click
         GetTemps(txtTEMP12, txtTEMP22, txtTEMP32)
         GetIDS(txtIDS1, txtIDS2)
     End Sub
 
     Private Sub btn_VGS_CMP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_VGS_CMP.Click
-        If SendCmd(&HE0, 1) = True Then Unpack({1, 2, 2}, {1}, cmbVGS1, txtVGS01, txtVGS11, cmbVGS2, txtVGS02, txtVGS12)
+        If SendCmd(&HE0, 1) = True Then Unpack(0, {1, 2, 2}, {1}, cmbVGS1, txtVGS01, txtVGS11, cmbVGS2, txtVGS02, txtVGS12)
     End Sub
 
     Private Sub btn_sVGS_CMP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_sVGS_CMP.Click
@@ -878,7 +957,7 @@ Partial Public Class BMIP
     End Sub
 
     Private Sub btnVgsTbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVgsTbl.Click
-        If SendCmd(&HE3, 1) = True Then Unpack({1, 2, 2}, {1}, Ttbl10, Vtbl30, Vtbl40, Ttbl11, Vtbl31, Vtbl41, Ttbl12, Vtbl32, Vtbl42, Ttbl13, Vtbl33, Vtbl43, Ttbl14, Vtbl34, Vtbl44)
+        If SendCmd(&HE3, 1) = True Then Unpack(0, {1, 2, 2}, {1}, Ttbl10, Vtbl30, Vtbl40, Ttbl11, Vtbl31, Vtbl41, Ttbl12, Vtbl32, Vtbl42, Ttbl13, Vtbl33, Vtbl43, Ttbl14, Vtbl34, Vtbl44)
     End Sub
 
     Private Sub btnsVgsTbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsVgsTbl.Click

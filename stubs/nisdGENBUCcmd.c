@@ -421,8 +421,8 @@ u8 GENBUC_STATUSFILE(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
 }
 
 /* Restarts the BUC: a received file becomes the running software, in the other bank, one minor
- * version on. */
-u8 GENBUC_BUC_RST(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+ * version on; the latched alarms, kept in RAM, are lost. */
+static u8 restart(void)
 {
     update();
     if (buc.received) {
@@ -431,8 +431,12 @@ u8 GENBUC_BUC_RST(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
         buc.active = !buc.active;
     }
     buc.updating = buc.received = 0;
+    memset(buc.log, 0, NALM);
+    update();
     return 0;
 }
+
+u8 GENBUC_BUC_RST(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6) { return restart(); }
 
 /* ---- Service commands ---- */
 
@@ -578,5 +582,45 @@ u8 GENBUC_GIFEQCAP(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
     update();
     p2[0] = buc.cap;
     put(p2 + 1, 2, 5 + buc.cap);
+    return 0;
+}
+
+/* Reply: the Threshold Parameter block (NPAR bytes): Detect and Cancel, row by row, of High Temp
+ * 1-4 (1 each, signed deg.C), Low Voltage 1-4, High Voltage 1-4 (2 each, tenths of a Volt) and
+ * Over Current 1-4 (2 each, tenths of an Amp); Power Limit (2, signed tenths dBm), VSWR (1, tenths),
+ * VSWR Mask (2, signed tenths dBm), FAN Start, Stop and Control Temp (1 each, signed deg.C), FAN
+ * Duty Max and min (1 each, %), FAN Duty Ratio (1, %/deg.C), FAN Life (4, minutes); the PS, Temp
+ * and IDS sensors' Offset and Gain (4 each, IEEE single); the Temp sensor selection of FAN, PA TBL,
+ * VVA TBL and VGS TBL (1 each: 0 TBL, 1 EXT). */
+u8 GENBUC_GPARAMVAL(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    update();
+    memcpy(p2, buc.par, NPAR);
+    return 0;
+}
+
+/* p1: GPARAMVAL's reply layout. */
+u8 GENBUC_SPARAMVAL(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    int i;
+
+    for (i = 0; i < 4; i++)
+        if (p1[P_SEL + i] > 1) return ERR;
+    update();
+    memcpy(buc.par, p1, NPAR);
+    update();
+    return 0;
+}
+
+/* Restarts the BUC, as BUC_RST does. */
+u8 GENBUC_BUC_REBOOT(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6) { return restart(); }
+
+/* info: the BUC information text, zero-terminated (255 characters at most); p4: the power class. */
+u8 GENBUC_SBUCINFO(u8 *p1, u8 *p2, const u8 *info, u32 p4, u32 p5, u32 p6)
+{
+    if (info == NULL || p4 > 0xFFFF) return ERR;
+    update();
+    snprintf(buc.info, sizeof buc.info, "%s", (const char *)info);
+    buc.pwcls = p4;
     return 0;
 }
