@@ -964,4 +964,61 @@ Partial Public Class BMIP
         SendCmd(&HE4, 1, data:=Pack({1, 2, 2}, {1}, Ttbl10, Vtbl30, Vtbl40, Ttbl11, Vtbl31, Vtbl41, Ttbl12, Vtbl32, Vtbl42, Ttbl13, Vtbl33, Vtbl43, Ttbl14, Vtbl34, Vtbl44))
     End Sub
 
+    ''' <summary>
+    ''' Direct Command: a command button chooses its code (from its name, Sd_user_01h is 01h) and
+    ''' sends it with the Parm row.
+    ''' </summary>
+    Private Sub Sd_Cmd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+            Sd_user_01h.Click, Sd_user_02h.Click, Sd_user_04h.Click, Sd_user_06h.Click, Sd_user_07h.Click, Sd_user_08h.Click,
+            Sd_user_0Ah.Click, Sd_user_0Bh.Click, Sd_user_0Ch.Click, Sd_user_0Dh.Click, Sd_user_0Fh.Click, Sd_user_10h.Click,
+            Sd_user_12h.Click, Sd_user_13h.Click, Sd_user_14h.Click, Sd_user_15h.Click, Sd_user_16h.Click, Sd_user_7Eh.Click,
+            Sd_srvc_D1h.Click, Sd_srvc_D2h.Click, Sd_srvc_D3h.Click, Sd_srvc_D4h.Click, Sd_srvc_D5h.Click, Sd_srvc_D6h.Click,
+            Sd_srvc_D7h.Click, Sd_srvc_D8h.Click, Sd_srvc_D9h.Click, Sd_srvc_DAh.Click, Sd_srvc_DBh.Click, Sd_srvc_DCh.Click,
+            Sd_srvc_DDh.Click, Sd_srvc_DEh.Click, Sd_srvc_DFh.Click, Sd_srvc_E0h.Click, Sd_srvc_E1h.Click, Sd_srvc_E2h.Click,
+            Sd_srvc_E3h.Click, Sd_srvc_E4h.Click, Sd_srvc_FAh.Click, Sd_srvc_FBh.Click, Sd_srvc_FCh.Click, Sd_srvc_FEh.Click
+
+        intCmd = CInt("&H" & Mid(sender.Name, 9, 2))
+        btnSend_Click(sender, e)
+
+    End Sub
+
+    ''' <summary>
+    ''' SEND: the chosen command with txtParm3..txtParm6 as its numeric arguments (blank = 0) and
+    ''' the hex bytes in txtParm7..txtParm10 (separated by spaces) as its data; for GBUCINFO and
+    ''' SBUCINFO the data bytes are the buffer of the third argument.
+    ''' </summary>
+    Private Sub btnSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSend.Click
+
+        Dim data As New List(Of Byte)
+
+        If intCmd = 0 Then
+            MsgBox("Choose a command first.;" + vbCrLf + vbCrLf + _
+                       "コマンドを選択してください;")
+            Exit Sub
+        End If
+
+        For Each t As TextBox In New TextBox() {txtParm7, txtParm8, txtParm9, txtParm10}
+            For Each h As String In Split(Trim(t.Text))
+                If h <> "" Then data.Add(Val("&H" & h) And &HFF)
+            Next
+        Next
+
+        If intCmd = &HFB Or intCmd = &HFC Then
+            ReDim RefDLL.ptrP3(256)
+            data.CopyTo(RefDLL.ptrP3)
+            SendCmd(intCmd, , Arg(txtParm4.Text), Arg(txtParm5.Text), Arg(txtParm6.Text), ptr3:=RefDLL.ptrP3)
+        Else
+            SendCmd(intCmd, Arg(txtParm3.Text), Arg(txtParm4.Text), Arg(txtParm5.Text), Arg(txtParm6.Text),
+                    If(data.Count = 0, Nothing, data.ToArray()))
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' USER, beside "User Command": back to the user commands alone (SCMDALLOW 0).
+    ''' </summary>
+    Private Sub btn_CmdUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_CmdUser.Click
+        SendCmd(&HFE, 0)
+    End Sub
+
 End Class

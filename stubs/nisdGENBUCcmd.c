@@ -62,6 +62,10 @@ static struct {
     u8 comptab[16][9];         /* power offset table by address, GPACOMPTABLE's layout */
     u16 freq[16];              /* frequency table by address, MHz */
     u8 poly[48];               /* power monitor polynomials, GPAPOLYTABLE's layout */
+    u8 patemp[10];             /* PA temperature table, GPATEMPTABLE's layout */
+    u8 overdet; short overlvl; /* PA over-detection: on, level in tenths dBm */
+    u16 carrier;               /* carrier frequency, MHz */
+    u8 allow;                  /* 1: service commands allowed */
     time_t on, fan;            /* power-on time, the fan timer's start */
     char info[256];
     u16 pwcls;
@@ -104,12 +108,15 @@ static void start(void)
     buc.par[P_FANSTART] = 40; buc.par[P_FANSTOP] = 35; buc.par[P_FANCTRL] = 45;
     buc.par[P_DUTYMAX] = 100; buc.par[P_DUTYMIN] = 20; buc.par[P_RATIO] = 5;
     put(buc.par + P_FANLIFE, 4, 3000000);
-    for (i = 0; i < 3; i++)   /* sensor offsets 0.0 and gains 1.0, as singles */
-        put(buc.par + P_SENSOR + 8 * i + 4, 4, 0x3F800000);
+    fput(buc.par + P_SENSOR + 4, 10);   /* sensor gains: PS Volt/Vadc, Temp deg C/Vadc, IDS Amp/Vadc */
+    fput(buc.par + P_SENSOR + 12, 100);
+    fput(buc.par + P_SENSOR + 20, 2);
     buc.ver[0][0] = buc.ver[1][0] = 1;
     buc.pwcls = 40;
     for (i = 0; i < 5; i++)   /* unused temperatures are 127 */
         buc.dactab[0][5 * i] = buc.dactab[1][5 * i] = 127;
+    for (i = 0; i < 5; i++)
+        buc.patemp[2 * i] = 127;
     for (i = 0; i < 16; i++) { /* power offsets at -40, +25 and +60 degC */
         buc.comptab[i][0] = -40; buc.comptab[i][3] = 25; buc.comptab[i][6] = 60;
     }
@@ -438,6 +445,48 @@ static u8 restart(void)
 
 u8 GENBUC_BUC_RST(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6) { return restart(); }
 
+/* p3: the carrier frequency in MHz. */
+u8 GENBUC_SCARFREQ(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    if (p3 > 0xFFFF) return ERR;
+    update(); buc.carrier = p3;
+    return 0;
+}
+
+/* Reply: the step attenuator (1, 0.5 dB steps). */
+u8 GENBUC_GATTGAIN(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6) { update(); p2[0] = buc.att; return 0; }
+
+/* Reply: the band filter (1: 0 Standard, 1 Universal). */
+u8 GENBUC_GBANDFILT(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6) { update(); p2[0] = buc.band; return 0; }
+
+/* Reply: the PLL reference (1: 0 Internal, 1 External). */
+u8 GENBUC_GPLLREF(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6) { update(); p2[0] = buc.pllref; return 0; }
+
+/* Reply: Transmit On/Off Control (1: 1 Enable), "TX ON" in it (1: 0 Open, 1 Short). */
+u8 GENBUC_GEXTPSONOFF(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    update();
+    p2[0] = buc.emute;
+    p2[1] = buc.offsel;
+    return 0;
+}
+
+/* p3: the fan control, 0 by temperature (the FAN thresholds), 1 at SFANCTRLDUTY's duty. */
+u8 GENBUC_SFANCTRLMODE(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    if (p3 > 1) return ERR;
+    update(); buc.fanmode = p3; update();
+    return 0;
+}
+
+/* p3: the fan duty cycle, 0..100 %. */
+u8 GENBUC_SFANCTRLDUTY(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    if (p3 > 100) return ERR;
+    update(); buc.fanduty = p3; update();
+    return 0;
+}
+
 /* ---- Service commands ---- */
 
 /* Reply, Fwd then Rev in each row: DATA (2, detector counts 0..4095), RAW (2, signed tenths dBm),
@@ -622,5 +671,76 @@ u8 GENBUC_SBUCINFO(u8 *p1, u8 *p2, const u8 *info, u32 p4, u32 p5, u32 p6)
     update();
     snprintf(buc.info, sizeof buc.info, "%s", (const char *)info);
     buc.pwcls = p4;
+    return 0;
+}
+
+/* Reply: rows Tp0..Tp4 of TEMP # (1, signed deg.C, 127 unused) and the PA gain offset (1, signed
+ * tenths dB). */
+u8 GENBUC_GPATEMPTABLE(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    update();
+    memcpy(p2, buc.patemp, 10);
+    return 0;
+}
+
+/* p1: GPATEMPTABLE's reply layout. */
+u8 GENBUC_SPATEMPTABLE(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    update();
+    memcpy(buc.patemp, p1, 10);
+    return 0;
+}
+
+/* Reply: the ADC counts (2 each, 0..4095 over 0..5 Vadc) behind TEMP1..4, PS1..4 and IDS1..4:
+ * Vadc = Monitor / Gain + Offset, with the threshold block's sensor offsets and gains. */
+u8 GENBUC_GPARAWDATA(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    int i;
+
+    update();
+    for (i = 0; i < 12; i++) {
+        int g = i < 4 ? 1 : i < 8 ? 0 : 2; /* sensor: 0 PS, 1 Temp, 2 IDS */
+        float mon = i < 4 ? temp(i) : i < 8 ? volt(i - 4) / 10.0f : ids(i - 8) / 10.0f;
+        float gain = fget(buc.par + P_SENSOR + 8 * g + 4);
+        float v = (gain != 0 ? mon / gain : 0) + fget(buc.par + P_SENSOR + 8 * g);
+        int n = (int)(v * 4095 / 5 + 0.5f);
+        put(p2 + 2 * i, 2, n < 0 ? 0 : n > 4095 ? 4095 : n);
+    }
+    return 0;
+}
+
+/* Reply: PA over-detection (1: 1 on), its level (2, signed tenths dBm). */
+u8 GENBUC_GPAOVERDET(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    update();
+    p2[0] = buc.overdet;
+    put(p2 + 1, 2, buc.overlvl);
+    return 0;
+}
+
+/* p3: PA over-detection, 1 on, 0 off; p4: its level in tenths dBm (two's complement, 2 bytes). */
+u8 GENBUC_SPAOVERDET(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    if (p3 > 1 || p4 > 0xFFFF) return ERR;
+    update();
+    buc.overdet = p3;
+    buc.overlvl = (short)p4;
+    return 0;
+}
+
+/* p3: 0 the VVAs, 1 the VGSs; p4: channel 1 or 2; p5: its DAC value 0..4095, as ExtData. */
+u8 GENBUC_SDACDATA(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    if (p3 > 1 || p4 < 1 || p4 > 2 || p5 > 4095) return ERR;
+    update();
+    put(buc.daccorr[p3] + 5 * (p4 - 1) + 1, 2, p5);
+    return 0;
+}
+
+/* p3: 0 user commands only, 1 service commands allowed. */
+u8 GENBUC_SCMDALLOW(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
+{
+    if (p3 > 1) return ERR;
+    update(); buc.allow = p3;
     return 0;
 }

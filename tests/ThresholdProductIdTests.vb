@@ -21,7 +21,7 @@ Public Class ThresholdProductIdTests
         w.btnGetThresh.PerformClick()
         Dim fields As Control() = {w.TH00, w.cTH03, w.TH04, w.cTH15, w.TH25, w.TH17, w.TH18, w.TH19, w.TH16, w.TH51, w.TH58, w.cmbTMP_PA, w.cmbTMP_VGS}
         Dim before = fields.Select(Function(f) f.Text).ToArray()
-        Assert.Equal({"85", "80", "20.0", "2.5", "45.0", "2.0", "30.0", "40", "3000000", "1", "0", "TBL", "TBL"}, before)
+        Assert.Equal({"85", "80", "20.0", "2.5", "45.0", "2.0", "30.0", "40", "3000000", "10", "0", "TBL", "TBL"}, before)
         CompensationTests.SetThenGet(w.btnSetThresh, w.btnGetThresh, fields,
                                      {"90", "-5", "19.5", "4.5", "-1.5", "2.5", "-10.0", "-12", "4000000", "0.125", "-0.5", "EXT", "EXT"})
         For i = 0 To fields.Length - 1
