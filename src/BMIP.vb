@@ -802,23 +802,27 @@ Partial Public Class BMIP
     End Sub
 
     ''' <summary>
+    ''' A Get and its Set (code + 1) on the same fields: setting sends the fields packed, else the
+    ''' Get's reply is shown in them. p3 is the first argument of both.
+    ''' </summary>
+    Private Sub GetSet(ByVal setting As Boolean, ByVal code As Integer, ByVal p3 As UInteger, ByVal widths() As Integer, ByVal scales() As Integer, ByVal ParamArray fields() As Control)
+        If setting = True Then
+            SendCmd(code + 1, p3, data:=Pack(widths, scales, fields))
+        ElseIf SendCmd(code, p3) = True Then
+            Unpack(0, widths, scales, fields)
+        End If
+    End Sub
+
+    ''' <summary>
     ''' GDACCORR/SDACCORR and GDACTABLE/SDACTABLE serve both pages: the first argument is 0 for the
     ''' VVAs (Compensation) and 1 for the VGSs (Compensation VGS).
     ''' </summary>
-    Private Sub btn_VVA_CMP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_VVA_CMP.Click
-        If SendCmd(&HE0, 0) = True Then Unpack(0, {1, 2, 2}, {1}, cmbVVA1, txtVVA01, txtVVA11, cmbVVA2, txtVVA02, txtVVA12)
+    Private Sub VvaCorr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_VVA_CMP.Click, btn_sVVA_CMP.Click
+        GetSet(sender Is btn_sVVA_CMP, &HE0, 0, {1, 2, 2}, {1}, cmbVVA1, txtVVA01, txtVVA11, cmbVVA2, txtVVA02, txtVVA12)
     End Sub
 
-    Private Sub btn_sVVA_CMP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_sVVA_CMP.Click
-        SendCmd(&HE1, 0, data:=Pack({1, 2, 2}, {1}, cmbVVA1, txtVVA01, txtVVA11, cmbVVA2, txtVVA02, txtVVA12))
-    End Sub
-
-    Private Sub btnVvaTbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVvaTbl.Click
-        If SendCmd(&HE3, 0) = True Then Unpack(0, {1, 2, 2}, {1}, Ttbl00, Vtbl10, Vtbl20, Ttbl01, Vtbl11, Vtbl21, Ttbl02, Vtbl12, Vtbl22, Ttbl03, Vtbl13, Vtbl23, Ttbl04, Vtbl14, Vtbl24)
-    End Sub
-
-    Private Sub btnsVvaTbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsVvaTbl.Click
-        SendCmd(&HE4, 0, data:=Pack({1, 2, 2}, {1}, Ttbl00, Vtbl10, Vtbl20, Ttbl01, Vtbl11, Vtbl21, Ttbl02, Vtbl12, Vtbl22, Ttbl03, Vtbl13, Vtbl23, Ttbl04, Vtbl14, Vtbl24))
+    Private Sub VvaTable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVvaTbl.Click, btnsVvaTbl.Click
+        GetSet(sender Is btnsVvaTbl, &HE3, 0, {1, 2, 2}, {1}, Ttbl00, Vtbl10, Vtbl20, Ttbl01, Vtbl11, Vtbl21, Ttbl02, Vtbl12, Vtbl22, Ttbl03, Vtbl13, Vtbl23, Ttbl04, Vtbl14, Vtbl24)
     End Sub
 
     Private Sub btn_VCAP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_VCAP.Click
@@ -829,12 +833,8 @@ Partial Public Class BMIP
         SendCmd(&HE6, Arg(txtVARCAP.Text))
     End Sub
 
-    Private Sub btnGPTbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGPTbl.Click
-        If SendCmd(&HD1, Arg(cmbFrq.Text)) = True Then Unpack(0, {1}, {1, 10, 10}, Ttbl0, Ptbl00, Ptbl10, Ttbl1, Ptbl01, Ptbl11, Ttbl2, Ptbl02, Ptbl12)
-    End Sub
-
-    Private Sub btnsGPTbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsGPTbl.Click
-        SendCmd(&HD2, Arg(cmbFrq.Text), data:=Pack({1}, {1, 10, 10}, Ttbl0, Ptbl00, Ptbl10, Ttbl1, Ptbl01, Ptbl11, Ttbl2, Ptbl02, Ptbl12))
+    Private Sub PowerOffsetTable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGPTbl.Click, btnsGPTbl.Click
+        GetSet(sender Is btnsGPTbl, &HD1, Arg(cmbFrq.Text), {1}, {1, 10, 10}, Ttbl0, Ptbl00, Ptbl10, Ttbl1, Ptbl01, Ptbl11, Ttbl2, Ptbl02, Ptbl12)
     End Sub
 
     Private Sub btn_FTable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_FTable.Click
@@ -845,23 +845,19 @@ Partial Public Class BMIP
         SendCmd(&HD4, Arg(cmbFrq.Text), Arg(txtFrq.Text))
     End Sub
 
-    Private Sub btnPoly_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPoly.Click
-        If SendCmd(&HD7) = True Then Unpack(0, {-4}, {1}, a00, a10, a01, a11, a02, a12, a03, a13, a04, a14, a05, a15)
-    End Sub
-
-    Private Sub btnsPoly_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsPoly.Click
-        SendCmd(&HD8, data:=Pack({-4}, {1}, a00, a10, a01, a11, a02, a12, a03, a13, a04, a14, a05, a15))
+    Private Sub Polynomial_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPoly.Click, btnsPoly.Click
+        GetSet(sender Is btnsPoly, &HD7, 0, {-4}, {1}, a00, a10, a01, a11, a02, a12, a03, a13, a04, a14, a05, a15)
     End Sub
 
     Private Sub btnRepeat3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRepeat3.Click
         btn_TMP_CMP_Click(sender, e)
         btn_Pmon_CMP_Click(sender, e)
-        btn_VVA_CMP_Click(sender, e)
-        btnVvaTbl_Click(sender, e)
+        VvaCorr_Click(btn_VVA_CMP, e)
+        VvaTable_Click(btnVvaTbl, e)
         btn_VCAP_Click(sender, e)
-        btnGPTbl_Click(sender, e)
+        PowerOffsetTable_Click(btnGPTbl, e)
         btn_FTable_Click(sender, e)
-        btnPoly_Click(sender, e)
+        Polynomial_Click(btnPoly, e)
     End Sub
 
     ''' <summary>
@@ -896,12 +892,8 @@ Partial Public Class BMIP
 
     End Sub
 
-    Private Sub btnGetThresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetThresh.Click
-        Thresholds(False)
-    End Sub
-
-    Private Sub btnSetThresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetThresh.Click
-        Thresholds(True)
+    Private Sub Thresholds_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetThresh.Click, btnSetThresh.Click
+        Thresholds(sender Is btnSetThresh)
     End Sub
 
     Private Sub btncGetProdId_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncGetProdId.Click
@@ -938,7 +930,7 @@ Partial Public Class BMIP
     End Sub
 
     Private Sub btnRepeat4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRepeat4.Click
-        btnGetThresh_Click(sender, e)
+        Thresholds(False)
         btncGetProdId_Click(sender, e)
         btnGetVersion_Click(sender, e)
     End Sub
@@ -948,20 +940,12 @@ Partial Public Class BMIP
         GetIDS(txtIDS1, txtIDS2)
     End Sub
 
-    Private Sub btn_VGS_CMP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_VGS_CMP.Click
-        If SendCmd(&HE0, 1) = True Then Unpack(0, {1, 2, 2}, {1}, cmbVGS1, txtVGS01, txtVGS11, cmbVGS2, txtVGS02, txtVGS12)
+    Private Sub VgsCorr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_VGS_CMP.Click, btn_sVGS_CMP.Click
+        GetSet(sender Is btn_sVGS_CMP, &HE0, 1, {1, 2, 2}, {1}, cmbVGS1, txtVGS01, txtVGS11, cmbVGS2, txtVGS02, txtVGS12)
     End Sub
 
-    Private Sub btn_sVGS_CMP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_sVGS_CMP.Click
-        SendCmd(&HE1, 1, data:=Pack({1, 2, 2}, {1}, cmbVGS1, txtVGS01, txtVGS11, cmbVGS2, txtVGS02, txtVGS12))
-    End Sub
-
-    Private Sub btnVgsTbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVgsTbl.Click
-        If SendCmd(&HE3, 1) = True Then Unpack(0, {1, 2, 2}, {1}, Ttbl10, Vtbl30, Vtbl40, Ttbl11, Vtbl31, Vtbl41, Ttbl12, Vtbl32, Vtbl42, Ttbl13, Vtbl33, Vtbl43, Ttbl14, Vtbl34, Vtbl44)
-    End Sub
-
-    Private Sub btnsVgsTbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsVgsTbl.Click
-        SendCmd(&HE4, 1, data:=Pack({1, 2, 2}, {1}, Ttbl10, Vtbl30, Vtbl40, Ttbl11, Vtbl31, Vtbl41, Ttbl12, Vtbl32, Vtbl42, Ttbl13, Vtbl33, Vtbl43, Ttbl14, Vtbl34, Vtbl44))
+    Private Sub VgsTable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVgsTbl.Click, btnsVgsTbl.Click
+        GetSet(sender Is btnsVgsTbl, &HE3, 1, {1, 2, 2}, {1}, Ttbl10, Vtbl30, Vtbl40, Ttbl11, Vtbl31, Vtbl41, Ttbl12, Vtbl32, Vtbl42, Ttbl13, Vtbl33, Vtbl43, Ttbl14, Vtbl34, Vtbl44)
     End Sub
 
     ''' <summary>

@@ -1,18 +1,9 @@
 ''' <summary>The Alarm&amp;Monitor page: detail alarms, their latch, fan, PA status, monitor values.</summary>
 Public Class AlarmMonitorTests
-    Implements IDisposable
-
-    Private ReadOnly w As BMIP
+    Inherits OnPage
 
     Public Sub New()
-        RefDLL.isDirect = True
-        Connect()
-        w = Main()
-        w.tsmPAGE2.PerformClick()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        CloseAll()
+        MyBase.New(2, direct:=True)
     End Sub
 
     ''' <summary>Sets TX, no attenuation and the PLL reference on the USER PAGE (Extend Menu).</summary>

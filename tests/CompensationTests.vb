@@ -1,19 +1,9 @@
 ''' <summary>The Compensation page (behind the service key): each Set then its Get, and the Gets.</summary>
 Public Class CompensationTests
-    Implements IDisposable
-
-    Private ReadOnly w As BMIP
+    Inherits OnPage
 
     Public Sub New()
-        RefDLL.isServise = True
-        RefDLL.isDirect = True
-        Connect()
-        w = Main()
-        w.tsmPAGE3.PerformClick()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        CloseAll()
+        MyBase.New(3, True, True)
     End Sub
 
     ''' <summary>Fills fields with values, SETs them, clears them and GETs them back.</summary>
@@ -55,7 +45,7 @@ Public Class CompensationTests
         w.cmbFrq.SelectedIndex = 4
         w.btnGPTbl.PerformClick()
         Assert.Equal("0.0", w.Ptbl00.Text)
-        Assert.Equal("D1h GPACOMPTABLE 4 0 0 0", w.Sd_frame.Lines.Reverse().Skip(1).First())
+        Assert.Equal("D1h GPACOMPTABLE 4 0 0 0", LastLine(w.Sd_frame))
     End Sub
 
     <Fact>

@@ -1,18 +1,9 @@
 ''' <summary>The Compensation VGS page (behind the service key).</summary>
 Public Class CompensationVgsTests
-    Implements IDisposable
-
-    Private ReadOnly w As BMIP
+    Inherits OnPage
 
     Public Sub New()
-        RefDLL.isServise = True
-        Connect()
-        w = Main()
-        w.tsmPAGE6.PerformClick()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        CloseAll()
+        MyBase.New(6, True)
     End Sub
 
     <Fact>

@@ -1,23 +1,10 @@
 ''' <summary>The Direct Command page: the command buttons with the Parm row, SEND and USER.</summary>
 Public Class DirectCommandTests
-    Implements IDisposable
-
-    Private ReadOnly w As BMIP
+    Inherits OnPage
 
     Public Sub New()
-        RefDLL.isDirect = True
-        Connect()
-        w = Main()
-        w.tsmPAGE5.PerformClick()
+        MyBase.New(5, direct:=True)
     End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        CloseAll()
-    End Sub
-
-    Private Function LastLine(ByVal box As TextBox) As String
-        Return box.Lines(box.Lines.Length - 2)
-    End Function
 
     <Fact>
     Public Sub AUserGetShowsItsReplyBytes()

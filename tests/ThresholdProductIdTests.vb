@@ -1,19 +1,9 @@
 ''' <summary>The Threshold&amp;ProductID page (behind the service key, with Extend Menu).</summary>
 Public Class ThresholdProductIdTests
-    Implements IDisposable
-
-    Private ReadOnly w As BMIP
+    Inherits OnPage
 
     Public Sub New()
-        RefDLL.isServise = True
-        RefDLL.isDirect = True
-        Connect()
-        w = Main()
-        w.tsmPAGE4.PerformClick()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        CloseAll()
+        MyBase.New(4, True, True)
     End Sub
 
     <Fact>
@@ -53,7 +43,7 @@ Public Class ThresholdProductIdTests
         w.Sd_Pll_Int.PerformClick()
         w.tsmPAGE4.PerformClick()
         w.btncBUCResart.PerformClick()
-        Assert.Equal("FAh BUC_REBOOT 0 0 0 0", w.Sd_frame.Lines.Reverse().Skip(1).First())
+        Assert.Equal("FAh BUC_REBOOT 0 0 0 0", LastLine(w.Sd_frame))
         w.tsmPAGE1.PerformClick()
         w.GetFault.PerformClick()
         Assert.Equal(" Normal", w.Alm11.Text)

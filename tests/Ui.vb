@@ -56,6 +56,11 @@ Module Ui
         Return Main().Visible
     End Function
 
+    ''' <summary>The last line of a frame (its text ends in a line break).</summary>
+    Function LastLine(ByVal box As TextBox) As String
+        Return box.Lines(box.Lines.Length - 2)
+    End Function
+
     ''' <summary>Closes both windows, so the next test starts the program anew.</summary>
     Sub CloseAll()
         For Each f In Application.OpenForms.Cast(Of Form).ToList()
@@ -66,3 +71,25 @@ Module Ui
         RefDLL.isDirect = False
     End Sub
 End Module
+
+''' <summary>
+''' Each test of a page: the main window connected over HOST in the given modes, on page n; both
+''' windows closed after it.
+''' </summary>
+Public MustInherit Class OnPage
+    Implements IDisposable
+
+    Protected ReadOnly w As BMIP
+
+    Protected Sub New(ByVal n As Integer, Optional ByVal service As Boolean = False, Optional ByVal direct As Boolean = False)
+        RefDLL.isServise = service
+        RefDLL.isDirect = direct
+        Connect()
+        w = Main()
+        CType(w.MenuStrip1.Items("tsmPAGE" & n), ToolStripMenuItem).PerformClick()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAll()
+    End Sub
+End Class

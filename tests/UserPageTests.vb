@@ -2,23 +2,11 @@ Imports System.IO
 
 ''' <summary>The USER PAGE: its Gets, every Set on it, Update Software and Get All Status.</summary>
 Public Class UserPageTests
-    Implements IDisposable
-
-    Private ReadOnly w As BMIP
+    Inherits OnPage
 
     Public Sub New()
-        RefDLL.isDirect = True
-        Connect()
-        w = Main()
+        MyBase.New(1, direct:=True)
     End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        CloseAll()
-    End Sub
-
-    Private Function LastLine(ByVal box As TextBox) As String
-        Return box.Lines(box.Lines.Length - 2)
-    End Function
 
     <Fact>
     Public Sub GetStatusShowsWhatTheSetsSet()
@@ -98,13 +86,18 @@ Public Class UserPageTests
         Assert.Equal("00 00 00 00 00 00 00 ", LastLine(w.Rd_frame))
     End Sub
 
-    <Fact>
-    Public Sub SendFileSendsARealFileAndRefusesAMissingOne()
+    ''' <summary>Sends a file of three bytes through Update Software, as Step1 and Step2 do.</summary>
+    Private Sub SendFile()
         Dim hex = Path.GetTempFileName()
         File.WriteAllText(hex, "abc")
         w.txtHexFile.Text = hex
         w.btnSndFile.PerformClick()
         File.Delete(hex)
+    End Sub
+
+    <Fact>
+    Public Sub SendFileSendsARealFileAndRefusesAMissingOne()
+        SendFile()
         Assert.Equal("7Dh STATUSFILE 0 0 0 0", LastLine(w.Sd_frame))
         Assert.Equal("01 00 00 00 03 01 26 ", LastLine(w.Rd_frame))
         w.btnSndFile.PerformClick()
@@ -114,13 +107,9 @@ Public Class UserPageTests
 
     <Fact>
     Public Sub BucResetRunsTheSentFile()
-        Dim hex = Path.GetTempFileName()
-        File.WriteAllText(hex, "abc")
         w.GetProdID.PerformClick()
         Dim before = w.txtVer.Text
-        w.txtHexFile.Text = hex
-        w.btnSndFile.PerformClick()
-        File.Delete(hex)
+        SendFile()
         w.btnBUCReset.PerformClick()
         Assert.Equal("7Eh BUC_RST 0 0 0 0", LastLine(w.Sd_frame))
         w.GetProdID.PerformClick()
