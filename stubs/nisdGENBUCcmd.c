@@ -47,9 +47,8 @@ enum { A_SUM, A_PLL, A_NEGV, A_OVERPWR, A_FANROT, A_FANLIFE, A_VSWR, A_TEMP, A_T
        A_TEMP3, A_DC, A_DC1, A_CUR, A_CUR1, A_CUR2, A_CUR3, A_CUR4, NALM };
 
 /* Offsets into the threshold block par[], in GPARAMVAL's layout; the Detect/Cancel rows by thr(). */
-enum { P_PWRLIM = 56, P_VSWR = 58,
-       P_VSWRMASK = 59, P_FANSTART = 61, P_FANSTOP = 62, P_FANCTRL = 63, P_DUTYMAX = 64,
-       P_DUTYMIN = 65, P_RATIO = 66, P_FANLIFE = 67, P_SENSOR = 71, P_SEL = 95, NPAR = 99 };
+enum { P_PWRLIM = 56, P_VSWR = 58, P_VSWRMASK = 59, P_FANSTART = 61, P_FANSTOP = 62, P_FANCTRL = 63,
+       P_DUTYMAX = 64, P_DUTYMIN = 65, P_RATIO = 66, P_FANLIFE = 67, P_SENSOR = 71, P_SEL = 95, NPAR = 99 };
 
 static struct {
     int started;
@@ -113,6 +112,7 @@ static void start(void)
     fput(buc.par + P_SENSOR + 20, 2);
     buc.ver[0][0] = buc.ver[1][0] = 1;
     buc.pwcls = 40;
+    buc.led = 1;
     for (i = 0; i < 5; i++)   /* unused temperatures are 127 */
         buc.dactab[0][5 * i] = buc.dactab[1][5 * i] = 127;
     for (i = 0; i < 5; i++)

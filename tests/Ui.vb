@@ -67,6 +67,10 @@ Module Ui
             f.Dispose()
         Next
         Application.DoEvents()
+        ' The disposed windows' finalizers run now, while no window draws: libgdiplus under Mono is
+        ' not safe to call from the finalizer thread while the UI thread draws.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         RefDLL.isServise = False
         RefDLL.isDirect = False
     End Sub

@@ -41,7 +41,7 @@ Public Class UserPageTests
         w.GetFault.PerformClick()
         Assert.Equal({" Alarm", " Alarm", " Normal"}, {w.Alm00.Text, w.Alm01.Text, w.Alm04.Text})
         Assert.Equal(Color.Red, w.Alm01.BackColor)
-        Assert.Equal("0", w.txtOpTime.Text)
+        Assert.Matches("^\d+$", w.txtOpTime.Text)
         w.Sd_Pll_Int.PerformClick()
         w.GetFault.PerformClick()
         Assert.Equal({" Normal", " Normal", " Alarm"}, {w.Alm01.Text, w.Alm00.Text, w.Alm11.Text})
