@@ -200,6 +200,13 @@ static void update(void)
 
 /* ---- User commands ---- */
 
+/* A Set of one stored value, p3, refused above max; and a Get of one, as the reply's one byte. */
+#define SET1(name, field, max) \
+    u8 GENBUC_##name(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6) \
+    { if (p3 > max) return ERR; update(); buc.field = p3; update(); return 0; }
+#define GET1(name, field) \
+    u8 GENBUC_##name(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6) { update(); p2[0] = buc.field; return 0; }
+
 /* Reply: PA status (1: 1 ON), PA power (2, signed tenths dBm), temperature max (1, signed deg.C),
  * step attenuator (1, 0.5 dB steps), band filter (1: 0 Standard, 1 Universal), PLL reference
  * (1: 0 Internal, 1 External), LED (1: 1 Enable), Ext.Mute control (1: 1 Enable), OFF selector
@@ -218,52 +225,22 @@ u8 GENBUC_GSYSSTATUS(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
 }
 
 /* p3: 1 TX on, 0 off. */
-u8 GENBUC_SPAONOFF(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
-{
-    if (p3 > 1) return ERR;
-    update(); buc.tx = p3; update();
-    return 0;
-}
+SET1(SPAONOFF, tx, 1)
 
 /* p3: the BUC address, 0..15. */
-u8 GENBUC_SBUCADR(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
-{
-    if (p3 > 15) return ERR;
-    update(); buc.adr = p3;
-    return 0;
-}
+SET1(SBUCADR, adr, 15)
 
 /* p3: the step attenuator in 0.5 dB steps (the index of cmbSatt). */
-u8 GENBUC_SATTGAIN(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
-{
-    if (p3 > 60) return ERR;
-    update(); buc.att = p3; update();
-    return 0;
-}
+SET1(SATTGAIN, att, 60)
 
 /* p3: 0 Standard, 1 Universal. */
-u8 GENBUC_SBANDFILT(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
-{
-    if (p3 > 1) return ERR;
-    update(); buc.band = p3;
-    return 0;
-}
+SET1(SBANDFILT, band, 1)
 
 /* p3: 0 Internal, 1 External. */
-u8 GENBUC_SPLLREF(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
-{
-    if (p3 > 1) return ERR;
-    update(); buc.pllref = p3; update();
-    return 0;
-}
+SET1(SPLLREF, pllref, 1)
 
 /* p3: 1 Enable, 0 Disable. */
-u8 GENBUC_SLEDONOFF(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
-{
-    if (p3 > 1) return ERR;
-    update(); buc.led = p3;
-    return 0;
-}
+SET1(SLEDONOFF, led, 1)
 
 /* p3: Transmit On/Off Control, 1 Enable, 0 Disable; p4: "TX ON" in it, 0 Open, 1 Short. */
 u8 GENBUC_SEXTPSONOFF(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
@@ -358,12 +335,7 @@ u8 GENBUC_GIDSRAWDATA(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
 }
 
 /* Reply: the BUC address (1). */
-u8 GENBUC_GBUCADR(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
-{
-    update();
-    p2[0] = buc.adr;
-    return 0;
-}
+GET1(GBUCADR, adr)
 
 /* info: a buffer that receives the BUC information text, zero-terminated; reply: power class (2). */
 u8 GENBUC_GBUCINFO(u8 *p1, u8 *p2, u8 *info, u32 p4, u32 p5, u32 p6)
@@ -446,21 +418,16 @@ static u8 restart(void)
 u8 GENBUC_BUC_RST(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6) { return restart(); }
 
 /* p3: the carrier frequency in MHz. */
-u8 GENBUC_SCARFREQ(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
-{
-    if (p3 > 0xFFFF) return ERR;
-    update(); buc.carrier = p3;
-    return 0;
-}
+SET1(SCARFREQ, carrier, 0xFFFF)
 
 /* Reply: the step attenuator (1, 0.5 dB steps). */
-u8 GENBUC_GATTGAIN(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6) { update(); p2[0] = buc.att; return 0; }
+GET1(GATTGAIN, att)
 
 /* Reply: the band filter (1: 0 Standard, 1 Universal). */
-u8 GENBUC_GBANDFILT(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6) { update(); p2[0] = buc.band; return 0; }
+GET1(GBANDFILT, band)
 
 /* Reply: the PLL reference (1: 0 Internal, 1 External). */
-u8 GENBUC_GPLLREF(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6) { update(); p2[0] = buc.pllref; return 0; }
+GET1(GPLLREF, pllref)
 
 /* Reply: Transmit On/Off Control (1: 1 Enable), "TX ON" in it (1: 0 Open, 1 Short). */
 u8 GENBUC_GEXTPSONOFF(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
@@ -472,20 +439,10 @@ u8 GENBUC_GEXTPSONOFF(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
 }
 
 /* p3: the fan control, 0 by temperature (the FAN thresholds), 1 at SFANCTRLDUTY's duty. */
-u8 GENBUC_SFANCTRLMODE(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
-{
-    if (p3 > 1) return ERR;
-    update(); buc.fanmode = p3; update();
-    return 0;
-}
+SET1(SFANCTRLMODE, fanmode, 1)
 
 /* p3: the fan duty cycle, 0..100 %. */
-u8 GENBUC_SFANCTRLDUTY(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
-{
-    if (p3 > 100) return ERR;
-    update(); buc.fanduty = p3; update();
-    return 0;
-}
+SET1(SFANCTRLDUTY, fanduty, 100)
 
 /* ---- Service commands ---- */
 
@@ -738,9 +695,4 @@ u8 GENBUC_SDACDATA(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
 }
 
 /* p3: 0 user commands only, 1 service commands allowed. */
-u8 GENBUC_SCMDALLOW(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
-{
-    if (p3 > 1) return ERR;
-    update(); buc.allow = p3;
-    return 0;
-}
+SET1(SCMDALLOW, allow, 1)
