@@ -207,6 +207,14 @@ static void update(void)
 #define GET1(name, field) \
     u8 GENBUC_##name(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6) { update(); p2[0] = buc.field; return 0; }
 
+/* A Get of a stored block of bytes as the reply, and its Set from p1. */
+#define GETBLK(name, field) \
+    u8 GENBUC_##name(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6) \
+    { update(); memcpy(p2, buc.field, sizeof buc.field); return 0; }
+#define SETBLK(name, field) \
+    u8 GENBUC_##name(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6) \
+    { update(); memcpy(buc.field, p1, sizeof buc.field); return 0; }
+
 /* Reply: PA status (1: 1 ON), PA power (2, signed tenths dBm), temperature max (1, signed deg.C),
  * step attenuator (1, 0.5 dB steps), band filter (1: 0 Standard, 1 Universal), PLL reference
  * (1: 0 Internal, 1 External), LED (1: 1 Enable), Ext.Mute control (1: 1 Enable), OFF selector
@@ -511,20 +519,10 @@ u8 GENBUC_SPAFREQTABLE(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
 
 /* Reply: the coefficients a0..a5 of y = a0 + a1x + ... + a5x^5, a row each, Fwd then Rev (4 each,
  * IEEE single). */
-u8 GENBUC_GPAPOLYTABLE(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
-{
-    update();
-    memcpy(p2, buc.poly, 48);
-    return 0;
-}
+GETBLK(GPAPOLYTABLE, poly)
 
 /* p1: GPAPOLYTABLE's reply layout. */
-u8 GENBUC_SPAPOLYTABLE(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
-{
-    update();
-    memcpy(buc.poly, p1, 48);
-    return 0;
-}
+SETBLK(SPAPOLYTABLE, poly)
 
 /* p3: 0 the VVAs, 1 the VGSs; reply: a row each for channels 1 and 2: Mode (1: 0 TBL, 1 EXT),
  * ExtData (2, 0..4095), CmpData (2, 0..4095). */
@@ -633,20 +631,10 @@ u8 GENBUC_SBUCINFO(u8 *p1, u8 *p2, const u8 *info, u32 p4, u32 p5, u32 p6)
 
 /* Reply: rows Tp0..Tp4 of TEMP # (1, signed deg.C, 127 unused) and the PA gain offset (1, signed
  * tenths dB). */
-u8 GENBUC_GPATEMPTABLE(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
-{
-    update();
-    memcpy(p2, buc.patemp, 10);
-    return 0;
-}
+GETBLK(GPATEMPTABLE, patemp)
 
 /* p1: GPATEMPTABLE's reply layout. */
-u8 GENBUC_SPATEMPTABLE(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
-{
-    update();
-    memcpy(buc.patemp, p1, 10);
-    return 0;
-}
+SETBLK(SPATEMPTABLE, patemp)
 
 /* Reply: the ADC counts (2 each, 0..4095 over 0..5 Vadc) behind TEMP1..4, PS1..4 and IDS1..4:
  * Vadc = Monitor / Gain + Offset, with the threshold block's sensor offsets and gains. */
