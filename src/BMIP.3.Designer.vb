@@ -564,7 +564,7 @@ Partial Class BMIP
         Me.btnRepeat2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnRepeat2.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.btnRepeat2.ForeColor = System.Drawing.Color.Black
-        Me.btnRepeat2.Location = New System.Drawing.Point(806, 292)
+        Me.btnRepeat2.Location = New System.Drawing.Point(806, 180)
         Me.btnRepeat2.Name = "btnRepeat2"
         Me.btnRepeat2.Size = New System.Drawing.Size(181, 98)
         Me.btnRepeat2.TabIndex = 450

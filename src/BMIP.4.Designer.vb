@@ -600,7 +600,7 @@ Partial Class BMIP
         Me.Panel8.Controls.Add(Me.txtPS1)
         Me.Panel8.Location = New System.Drawing.Point(845, 48)
         Me.Panel8.Name = "Panel8"
-        Me.Panel8.Size = New System.Drawing.Size(103, 120)
+        Me.Panel8.Size = New System.Drawing.Size(103, 325)
         Me.Panel8.TabIndex = 443
         '
         'TextIDS4

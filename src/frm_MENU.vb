@@ -65,10 +65,9 @@ Public Class frm_MENU
                 End If
                 RefDLL.intP6 = 3000
             Else
-                If MsgBox("Fill in COM number.;" + vbCrLf + vbCrLf + _
-                              "COM番号がありません;", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
-                    Exit Sub
-                End If
+                MsgBox("Fill in COM number.;" + vbCrLf + vbCrLf + _
+                              "COM番号がありません;", MsgBoxStyle.OkCancel)
+                Exit Sub
             End If
         Else
             If selTcp = stopFlag Then
@@ -76,10 +75,9 @@ Public Class frm_MENU
                     RefDLL.intP3 = 0
                     RefDLL.intP6 = 3000
                 Else
-                    If MsgBox("Invarid destination address.;" + vbCrLf + vbCrLf + _
-                                  "無効なHOST名またはIPアドレスです;", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
-                        Exit Sub
-                    End If
+                    MsgBox("Invarid destination address.;" + vbCrLf + vbCrLf + _
+                                  "無効なHOST名またはIPアドレスです;", MsgBoxStyle.OkCancel)
+                    Exit Sub
                 End If
             End If
         End If

@@ -69,6 +69,11 @@ Public Class AlarmMonitorTests
         SetUser(False, False)
         w.btnGMon.PerformClick()
         Assert.Equal({"28", "30", "24.0", "-30.0", "0.0"}, {w.txtTMP1.Text, w.txtTMP2.Text, w.txtPS1.Text, w.txtPW1s.Text, w.TextIDS1.Text})
+        ' The IDS readings can be seen: inside their panel, and not under Get All Status.
+        For Each box In {w.TextIDS1, w.TextIDS2, w.TextIDS3, w.TextIDS4}
+            Assert.True(w.Panel8.ClientRectangle.Contains(box.Bounds))
+            Assert.False(w.Panel8.RectangleToScreen(box.Bounds).IntersectsWith(w.GroupBox2.RectangleToScreen(w.btnRepeat2.Bounds)))
+        Next
     End Sub
 
     <Fact>

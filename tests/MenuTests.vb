@@ -56,6 +56,9 @@ Public Class MenuTests
         m.RadioButton1.Checked = True
         m.ComboBox1.Text = ""
         Assert.StartsWith("Fill in COM number.", Answer("OK", AddressOf m.btn_Connect.PerformClick))
+        ' Cancel stops too: nothing connects over the host field instead.
+        m.TextBox1.Text = "localhost"
+        Assert.StartsWith("Fill in COM number.", Answer("Cancel", AddressOf m.btn_Connect.PerformClick))
         Assert.False(Main().Visible)
     End Sub
 
