@@ -136,15 +136,13 @@ Module RefDLL
     Public Function Txt2Byte(ByVal Contents As String) As Byte()
 
         Dim ary(0) As Byte
-        Dim rtnam As Byte
         Dim i As Integer = 0
         ary(0) = 0
 
         Try
             For i = 1 To Contents.Length
-                rtnam = Asc(Mid(Contents, i, 1))
                 ReDim Preserve ary(i - 1)
-                ary(i - 1) = rtnam
+                ary(i - 1) = Asc(Mid(Contents, i, 1))
             Next
         Catch ex As Exception
             ' On failure any bytes already converted are dropped rather than returned in part.

@@ -42,11 +42,6 @@ Public Class frm_MENU
 
     Private Sub btn_Connect_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_Connect.Click
 
-        Dim stopFlag As Boolean = True
-        Dim tmp As String = "OK"
-        Dim destAddr As String = TextBox1.Text
-        Dim selDev As String = ComboBox1.Text
-
         ' All RefDLL parameters are reset first, so values from an earlier failed attempt do not
         ' reach GENBUC_Config.
         clrParm()
@@ -70,7 +65,7 @@ Public Class frm_MENU
                 Exit Sub
             End If
         Else
-            If selTcp = stopFlag Then
+            If selTcp = True Then
                 If TextBox1.Text <> "" Then
                     RefDLL.intP3 = 0
                     RefDLL.intP6 = 3000
@@ -82,8 +77,8 @@ Public Class frm_MENU
             End If
         End If
 
-        RefDLL.cnfP1 = destAddr
-        RefDLL.cnfP2 = selDev
+        RefDLL.cnfP1 = TextBox1.Text
+        RefDLL.cnfP2 = ComboBox1.Text
         RefDLL.cnfP3 = RefDLL.intP3
         RefDLL.cnfP4 = RefDLL.intP4
         RefDLL.cnfP5 = RefDLL.intP5
@@ -106,17 +101,14 @@ Public Class frm_MENU
 
     Private Sub StartUpWindow()
 
-        Dim tmp As String = "OK"
-
         Try
             BMIP.Select()
             BMIP.Show()
             ' The menu is hidden, not closed, because FormClosed disposes this form.
             Me.Hide()
         Catch ex As Exception
-            tmp = ex.Message()
             MsgBox("Configuration error.;" + vbCrLf + vbCrLf + _
-                      tmp + ";")
+                      ex.Message + ";")
             Exit Try
         End Try
 
