@@ -368,7 +368,7 @@ Partial Public Class BMIP
         Dim items() As ToolStripMenuItem = {tsmPAGE1, tsmPAGE2, tsmPAGE3, tsmPAGE4, tsmPAGE5, tsmPAGE6}
         Dim pages() As GroupBox = {GroupBox1, GroupBox2, GroupBox3, GroupBox4, GroupBox5, GroupBox6}
 
-        For i As Integer = 0 To 5
+        For i As Integer = 0 To items.Length - 1
             pages(i).Visible = (items(i) Is sender)
             items(i).BackColor = IIf(items(i) Is sender, Color.GreenYellow, Color.LightGray)
         Next

@@ -482,7 +482,7 @@ u8 GENBUC_GPACOMPTABLE(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
 {
     if (p3 > 15) return ERR;
     update();
-    memcpy(p2, buc.comptab[p3], 9);
+    memcpy(p2, buc.comptab[p3], sizeof buc.comptab[p3]);
     return 0;
 }
 
@@ -495,7 +495,7 @@ u8 GENBUC_SPACOMPTABLE(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
     for (i = 0; i < 3; i++)
         if (abs((signed char)p1[3 * i + 1]) > 50 || abs((signed char)p1[3 * i + 2]) > 50) return ERR;
     update();
-    memcpy(buc.comptab[p3], p1, 9);
+    memcpy(buc.comptab[p3], p1, sizeof buc.comptab[p3]);
     return 0;
 }
 
@@ -530,7 +530,7 @@ u8 GENBUC_GDACCORR(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
 {
     if (p3 > 1) return ERR;
     update();
-    memcpy(p2, buc.daccorr[p3], 10);
+    memcpy(p2, buc.daccorr[p3], sizeof buc.daccorr[p3]);
     return 0;
 }
 
@@ -543,7 +543,7 @@ u8 GENBUC_SDACCORR(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
     for (i = 0; i < 2; i++)
         if (p1[5 * i] > 1 || get(p1 + 5 * i + 1, 2) > 4095 || get(p1 + 5 * i + 3, 2) > 4095) return ERR;
     update();
-    memcpy(buc.daccorr[p3], p1, 10);
+    memcpy(buc.daccorr[p3], p1, sizeof buc.daccorr[p3]);
     return 0;
 }
 
@@ -553,7 +553,7 @@ u8 GENBUC_GDACTABLE(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
 {
     if (p3 > 1) return ERR;
     update();
-    memcpy(p2, buc.dactab[p3], 25);
+    memcpy(p2, buc.dactab[p3], sizeof buc.dactab[p3]);
     return 0;
 }
 
@@ -566,7 +566,7 @@ u8 GENBUC_SDACTABLE(u8 *p1, u8 *p2, u32 p3, u32 p4, u32 p5, u32 p6)
     for (i = 0; i < 5; i++)
         if (get(p1 + 5 * i + 1, 2) > 4095 || get(p1 + 5 * i + 3, 2) > 4095) return ERR;
     update();
-    memcpy(buc.dactab[p3], p1, 25);
+    memcpy(buc.dactab[p3], p1, sizeof buc.dactab[p3]);
     return 0;
 }
 

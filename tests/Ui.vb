@@ -90,7 +90,7 @@ Public MustInherit Class OnPage
         RefDLL.isDirect = direct
         Connect()
         w = Main()
-        CType(w.MenuStrip1.Items("tsmPAGE" & n), ToolStripMenuItem).PerformClick()
+        w.MenuStrip1.Items("tsmPAGE" & n).PerformClick()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
