@@ -163,7 +163,7 @@ Public Class frm_MENU
             If IsNothing(arr(0)) = False Then
                 ' The names are reversed, so the last enumerated port becomes the default. COM1,
                 ' COM3 gives COM3 first.
-                Dim rev() As String = RevseCOM(arr)
+                Dim rev() As String = ReverseCOM(arr)
                 For Each Str As String In rev
                     ComboBox1.Items.Add(Str)
                 Next
@@ -280,7 +280,7 @@ Public Class frm_MENU
 
     End Function
 
-    Private Function RevseCOM(ByVal str() As String) As String()
+    Private Function ReverseCOM(ByVal str() As String) As String()
         ' An empty input gives arrSize -1 and an empty result.
         Dim arrSize As Integer = str.Length - 1
         Dim tmp() As String
